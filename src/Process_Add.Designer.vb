@@ -1,0 +1,907 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Process_Add
+    Inherits System.Windows.Forms.Form
+
+    'Form 重写 Dispose，以清理组件列表。
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Windows 窗体设计器所必需的
+    Private components As System.ComponentModel.IContainer
+
+    '注意: 以下过程是 Windows 窗体设计器所必需的
+    '可以使用 Windows 窗体设计器修改它。  
+    '不要使用代码编辑器修改它。
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle4 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle5 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle6 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle7 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Me.LineX1 = New TClass.lineX()
+        Me.Panel12 = New System.Windows.Forms.Panel()
+        Me.Label20 = New System.Windows.Forms.Label()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.txt_ColorNo = New TClass.text()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.txt_cuscode = New TClass.text()
+        Me.txt_cusname = New TClass.text()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.txt_matcode = New TClass.text()
+        Me.txt_matname = New TClass.text()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.txt_prodcolor = New TClass.text()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.txt_remarks = New TClass.text()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.txt_DyeLotNo = New TClass.text()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.txt_ProdName = New TClass.text()
+        Me.btn_ProdName = New System.Windows.Forms.Button()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.txt_MachineNo = New TClass.text()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.ComboBox1 = New System.Windows.Forms.ComboBox()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.DatePicker = New System.Windows.Forms.DateTimePicker()
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.txt_FormNo = New TClass.text()
+        Me.Grid1 = New TClass.grid()
+        Me.col_Step = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.col_DyeCategory = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.LineX2 = New TClass.lineX()
+        Me.Button5 = New System.Windows.Forms.Button()
+        Me.btn_Save = New System.Windows.Forms.Button()
+        Me.btn_SearchColorNo = New System.Windows.Forms.Button()
+        Me.Label22 = New System.Windows.Forms.Label()
+        Me.txt_weight = New TClass.text()
+        Me.Label25 = New System.Windows.Forms.Label()
+        Me.txt_pieces = New TClass.text()
+        Me.Button6 = New System.Windows.Forms.Button()
+        Me.CheckBox1 = New System.Windows.Forms.CheckBox()
+        Me.Label14 = New System.Windows.Forms.Label()
+        Me.txt_WaterRatio = New TClass.text()
+        Me.Label15 = New System.Windows.Forms.Label()
+        Me.txt_WaterQty = New TClass.text()
+        Me.Label16 = New System.Windows.Forms.Label()
+        Me.Button1 = New System.Windows.Forms.Button()
+        Me.CheckBox2 = New System.Windows.Forms.CheckBox()
+        Me.ProcessBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DyeDb = New TieDye.DyeDb()
+        Me.DyeCodeDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DyeModelDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DyeNameDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DyeUnitsDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.BasicQytDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.ActualQytDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.ProcStep12BindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.ProcessTableAdapter = New TieDye.DyeDbTableAdapters.ProcessTableAdapter()
+        Me.ProcStep12TableAdapter = New TieDye.DyeDbTableAdapters.ProcStep12TableAdapter()
+        Me.Panel12.SuspendLayout()
+        CType(Me.Grid1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ProcessBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DyeDb, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ProcStep12BindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'LineX1
+        '
+        Me.LineX1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.LineX1.Location = New System.Drawing.Point(4, 53)
+        Me.LineX1.Name = "LineX1"
+        Me.LineX1.Size = New System.Drawing.Size(1340, 3)
+        Me.LineX1.TabIndex = 92
+        '
+        'Panel12
+        '
+        Me.Panel12.Anchor = System.Windows.Forms.AnchorStyles.Top
+        Me.Panel12.Controls.Add(Me.Label20)
+        Me.Panel12.Controls.Add(Me.Label1)
+        Me.Panel12.Controls.Add(Me.Label9)
+        Me.Panel12.Location = New System.Drawing.Point(306, 0)
+        Me.Panel12.Name = "Panel12"
+        Me.Panel12.Size = New System.Drawing.Size(741, 53)
+        Me.Panel12.TabIndex = 91
+        '
+        'Label20
+        '
+        Me.Label20.BackColor = System.Drawing.Color.DodgerBlue
+        Me.Label20.Location = New System.Drawing.Point(478, 26)
+        Me.Label20.Name = "Label20"
+        Me.Label20.Size = New System.Drawing.Size(260, 2)
+        Me.Label20.TabIndex = 3
+        '
+        'Label1
+        '
+        Me.Label1.BackColor = System.Drawing.Color.DodgerBlue
+        Me.Label1.Location = New System.Drawing.Point(5, 26)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(260, 2)
+        Me.Label1.TabIndex = 2
+        '
+        'Label9
+        '
+        Me.Label9.Font = New System.Drawing.Font("楷体", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.Label9.ForeColor = System.Drawing.Color.DodgerBlue
+        Me.Label9.Location = New System.Drawing.Point(242, 9)
+        Me.Label9.Name = "Label9"
+        Me.Label9.Size = New System.Drawing.Size(265, 37)
+        Me.Label9.TabIndex = 1
+        Me.Label9.Text = "新工艺单"
+        Me.Label9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Location = New System.Drawing.Point(20, 72)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(29, 12)
+        Me.Label3.TabIndex = 137
+        Me.Label3.Text = "色号"
+        '
+        'txt_ColorNo
+        '
+        Me.txt_ColorNo.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ProcessBindingSource, "ColorNo", True))
+        Me.txt_ColorNo.DisabledForeColor = System.Drawing.Color.Gray
+        Me.txt_ColorNo.Font = New System.Drawing.Font("宋体", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.txt_ColorNo.Location = New System.Drawing.Point(54, 67)
+        Me.txt_ColorNo.Name = "txt_ColorNo"
+        Me.txt_ColorNo.p_AutoTab = True
+        Me.txt_ColorNo.p_decimal = 3
+        Me.txt_ColorNo.p_oldtext = ""
+        Me.txt_ColorNo.p_RemoveZeros = True
+        Me.txt_ColorNo.P_ValueType = ""
+        Me.txt_ColorNo.Size = New System.Drawing.Size(99, 22)
+        Me.txt_ColorNo.TabIndex = 0
+        '
+        'Label4
+        '
+        Me.Label4.AutoSize = True
+        Me.Label4.Location = New System.Drawing.Point(213, 72)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(29, 12)
+        Me.Label4.TabIndex = 139
+        Me.Label4.Text = "客户"
+        '
+        'txt_cuscode
+        '
+        Me.txt_cuscode.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ProcessBindingSource, "CusCode", True))
+        Me.txt_cuscode.DisabledForeColor = System.Drawing.Color.Gray
+        Me.txt_cuscode.Enabled = False
+        Me.txt_cuscode.Font = New System.Drawing.Font("宋体", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.txt_cuscode.Location = New System.Drawing.Point(244, 67)
+        Me.txt_cuscode.Name = "txt_cuscode"
+        Me.txt_cuscode.p_AutoTab = True
+        Me.txt_cuscode.p_decimal = 3
+        Me.txt_cuscode.p_oldtext = ""
+        Me.txt_cuscode.p_RemoveZeros = True
+        Me.txt_cuscode.P_ValueType = ""
+        Me.txt_cuscode.ReadOnly = True
+        Me.txt_cuscode.Size = New System.Drawing.Size(68, 22)
+        Me.txt_cuscode.TabIndex = 2
+        '
+        'txt_cusname
+        '
+        Me.txt_cusname.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ProcessBindingSource, "CusName", True))
+        Me.txt_cusname.DisabledForeColor = System.Drawing.Color.Gray
+        Me.txt_cusname.Enabled = False
+        Me.txt_cusname.Font = New System.Drawing.Font("宋体", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.txt_cusname.Location = New System.Drawing.Point(312, 67)
+        Me.txt_cusname.Name = "txt_cusname"
+        Me.txt_cusname.p_AutoTab = True
+        Me.txt_cusname.p_decimal = 3
+        Me.txt_cusname.p_oldtext = ""
+        Me.txt_cusname.p_RemoveZeros = True
+        Me.txt_cusname.P_ValueType = ""
+        Me.txt_cusname.ReadOnly = True
+        Me.txt_cusname.Size = New System.Drawing.Size(158, 22)
+        Me.txt_cusname.TabIndex = 3
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.Location = New System.Drawing.Point(200, 105)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(41, 12)
+        Me.Label5.TabIndex = 17
+        Me.Label5.Text = "原材料"
+        '
+        'txt_matcode
+        '
+        Me.txt_matcode.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ProcessBindingSource, "MatCode", True))
+        Me.txt_matcode.DisabledForeColor = System.Drawing.Color.Gray
+        Me.txt_matcode.Enabled = False
+        Me.txt_matcode.Font = New System.Drawing.Font("宋体", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.txt_matcode.Location = New System.Drawing.Point(244, 100)
+        Me.txt_matcode.Name = "txt_matcode"
+        Me.txt_matcode.p_AutoTab = True
+        Me.txt_matcode.p_decimal = 3
+        Me.txt_matcode.p_oldtext = ""
+        Me.txt_matcode.p_RemoveZeros = True
+        Me.txt_matcode.P_ValueType = ""
+        Me.txt_matcode.ReadOnly = True
+        Me.txt_matcode.Size = New System.Drawing.Size(68, 22)
+        Me.txt_matcode.TabIndex = 18
+        '
+        'txt_matname
+        '
+        Me.txt_matname.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ProcessBindingSource, "MatName", True))
+        Me.txt_matname.DisabledForeColor = System.Drawing.Color.Gray
+        Me.txt_matname.Enabled = False
+        Me.txt_matname.Font = New System.Drawing.Font("宋体", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.txt_matname.Location = New System.Drawing.Point(312, 100)
+        Me.txt_matname.Name = "txt_matname"
+        Me.txt_matname.p_AutoTab = True
+        Me.txt_matname.p_decimal = 3
+        Me.txt_matname.p_oldtext = ""
+        Me.txt_matname.p_RemoveZeros = True
+        Me.txt_matname.P_ValueType = ""
+        Me.txt_matname.ReadOnly = True
+        Me.txt_matname.Size = New System.Drawing.Size(179, 22)
+        Me.txt_matname.TabIndex = 19
+        '
+        'Label6
+        '
+        Me.Label6.AutoSize = True
+        Me.Label6.Location = New System.Drawing.Point(515, 73)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(53, 12)
+        Me.Label6.TabIndex = 4
+        Me.Label6.Text = "成品颜色"
+        '
+        'txt_prodcolor
+        '
+        Me.txt_prodcolor.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ProcessBindingSource, "ProdColor", True))
+        Me.txt_prodcolor.DisabledForeColor = System.Drawing.Color.Gray
+        Me.txt_prodcolor.Enabled = False
+        Me.txt_prodcolor.Font = New System.Drawing.Font("宋体", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.txt_prodcolor.Location = New System.Drawing.Point(568, 68)
+        Me.txt_prodcolor.Name = "txt_prodcolor"
+        Me.txt_prodcolor.p_AutoTab = True
+        Me.txt_prodcolor.p_decimal = 3
+        Me.txt_prodcolor.p_oldtext = ""
+        Me.txt_prodcolor.p_RemoveZeros = True
+        Me.txt_prodcolor.P_ValueType = ""
+        Me.txt_prodcolor.ReadOnly = True
+        Me.txt_prodcolor.Size = New System.Drawing.Size(99, 22)
+        Me.txt_prodcolor.TabIndex = 5
+        '
+        'Label7
+        '
+        Me.Label7.AutoSize = True
+        Me.Label7.Location = New System.Drawing.Point(534, 105)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(29, 12)
+        Me.Label7.TabIndex = 20
+        Me.Label7.Text = "备注"
+        '
+        'txt_remarks
+        '
+        Me.txt_remarks.CausesValidation = False
+        Me.txt_remarks.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ProcessBindingSource, "Remarks", True))
+        Me.txt_remarks.DisabledForeColor = System.Drawing.Color.Gray
+        Me.txt_remarks.Enabled = False
+        Me.txt_remarks.Font = New System.Drawing.Font("宋体", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.txt_remarks.Location = New System.Drawing.Point(568, 100)
+        Me.txt_remarks.Name = "txt_remarks"
+        Me.txt_remarks.p_AutoTab = True
+        Me.txt_remarks.p_decimal = 3
+        Me.txt_remarks.p_oldtext = ""
+        Me.txt_remarks.p_RemoveZeros = True
+        Me.txt_remarks.P_ValueType = ""
+        Me.txt_remarks.Size = New System.Drawing.Size(337, 22)
+        Me.txt_remarks.TabIndex = 21
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(19, 105)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(29, 12)
+        Me.Label2.TabIndex = 15
+        Me.Label2.Text = "缸号"
+        '
+        'txt_DyeLotNo
+        '
+        Me.txt_DyeLotNo.CausesValidation = False
+        Me.txt_DyeLotNo.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ProcessBindingSource, "DyeLotNO", True))
+        Me.txt_DyeLotNo.DisabledForeColor = System.Drawing.Color.Gray
+        Me.txt_DyeLotNo.Enabled = False
+        Me.txt_DyeLotNo.Font = New System.Drawing.Font("宋体", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.txt_DyeLotNo.Location = New System.Drawing.Point(54, 100)
+        Me.txt_DyeLotNo.Name = "txt_DyeLotNo"
+        Me.txt_DyeLotNo.p_AutoTab = True
+        Me.txt_DyeLotNo.p_decimal = 3
+        Me.txt_DyeLotNo.p_oldtext = ""
+        Me.txt_DyeLotNo.p_RemoveZeros = True
+        Me.txt_DyeLotNo.P_ValueType = ""
+        Me.txt_DyeLotNo.Size = New System.Drawing.Size(99, 22)
+        Me.txt_DyeLotNo.TabIndex = 16
+        '
+        'Label8
+        '
+        Me.Label8.AutoSize = True
+        Me.Label8.Location = New System.Drawing.Point(720, 75)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Size = New System.Drawing.Size(53, 12)
+        Me.Label8.TabIndex = 6
+        Me.Label8.Text = "成品名称"
+        '
+        'txt_ProdName
+        '
+        Me.txt_ProdName.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ProcessBindingSource, "ProdName", True))
+        Me.txt_ProdName.DisabledForeColor = System.Drawing.Color.Gray
+        Me.txt_ProdName.Enabled = False
+        Me.txt_ProdName.Font = New System.Drawing.Font("宋体", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.txt_ProdName.Location = New System.Drawing.Point(775, 70)
+        Me.txt_ProdName.Name = "txt_ProdName"
+        Me.txt_ProdName.p_AutoTab = True
+        Me.txt_ProdName.p_decimal = 3
+        Me.txt_ProdName.p_oldtext = ""
+        Me.txt_ProdName.p_RemoveZeros = True
+        Me.txt_ProdName.P_ValueType = ""
+        Me.txt_ProdName.Size = New System.Drawing.Size(99, 22)
+        Me.txt_ProdName.TabIndex = 7
+        '
+        'btn_ProdName
+        '
+        Me.btn_ProdName.Enabled = False
+        Me.btn_ProdName.Location = New System.Drawing.Point(874, 68)
+        Me.btn_ProdName.Name = "btn_ProdName"
+        Me.btn_ProdName.Size = New System.Drawing.Size(31, 25)
+        Me.btn_ProdName.TabIndex = 8
+        Me.btn_ProdName.TabStop = False
+        Me.btn_ProdName.Text = "..."
+        Me.btn_ProdName.UseVisualStyleBackColor = True
+        '
+        'Label10
+        '
+        Me.Label10.AutoSize = True
+        Me.Label10.Location = New System.Drawing.Point(923, 106)
+        Me.Label10.Name = "Label10"
+        Me.Label10.Size = New System.Drawing.Size(29, 12)
+        Me.Label10.TabIndex = 22
+        Me.Label10.Text = "机号"
+        '
+        'txt_MachineNo
+        '
+        Me.txt_MachineNo.CausesValidation = False
+        Me.txt_MachineNo.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ProcessBindingSource, "MachineNo", True))
+        Me.txt_MachineNo.DisabledForeColor = System.Drawing.Color.Gray
+        Me.txt_MachineNo.Enabled = False
+        Me.txt_MachineNo.Font = New System.Drawing.Font("宋体", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.txt_MachineNo.Location = New System.Drawing.Point(955, 101)
+        Me.txt_MachineNo.Name = "txt_MachineNo"
+        Me.txt_MachineNo.p_AutoTab = True
+        Me.txt_MachineNo.p_decimal = 3
+        Me.txt_MachineNo.p_oldtext = ""
+        Me.txt_MachineNo.p_RemoveZeros = True
+        Me.txt_MachineNo.P_ValueType = ""
+        Me.txt_MachineNo.Size = New System.Drawing.Size(60, 22)
+        Me.txt_MachineNo.TabIndex = 23
+        '
+        'Label11
+        '
+        Me.Label11.AutoSize = True
+        Me.Label11.Location = New System.Drawing.Point(1030, 106)
+        Me.Label11.Name = "Label11"
+        Me.Label11.Size = New System.Drawing.Size(29, 12)
+        Me.Label11.TabIndex = 24
+        Me.Label11.Text = "班次"
+        '
+        'ComboBox1
+        '
+        Me.ComboBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ProcessBindingSource, "Shift", True))
+        Me.ComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox1.Enabled = False
+        Me.ComboBox1.FormattingEnabled = True
+        Me.ComboBox1.Items.AddRange(New Object() {"日班", "夜班", "中班"})
+        Me.ComboBox1.Location = New System.Drawing.Point(1062, 102)
+        Me.ComboBox1.Name = "ComboBox1"
+        Me.ComboBox1.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox1.TabIndex = 25
+        '
+        'Label12
+        '
+        Me.Label12.AutoSize = True
+        Me.Label12.Location = New System.Drawing.Point(1142, 76)
+        Me.Label12.Name = "Label12"
+        Me.Label12.Size = New System.Drawing.Size(53, 12)
+        Me.Label12.TabIndex = 13
+        Me.Label12.Text = "开单日期"
+        '
+        'DatePicker
+        '
+        Me.DatePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.DatePicker.Location = New System.Drawing.Point(1201, 72)
+        Me.DatePicker.Name = "DatePicker"
+        Me.DatePicker.Size = New System.Drawing.Size(129, 21)
+        Me.DatePicker.TabIndex = 14
+        '
+        'Label13
+        '
+        Me.Label13.AutoSize = True
+        Me.Label13.Location = New System.Drawing.Point(1166, 105)
+        Me.Label13.Name = "Label13"
+        Me.Label13.Size = New System.Drawing.Size(29, 12)
+        Me.Label13.TabIndex = 26
+        Me.Label13.Text = "单号"
+        '
+        'txt_FormNo
+        '
+        Me.txt_FormNo.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ProcessBindingSource, "FormNo", True))
+        Me.txt_FormNo.DisabledForeColor = System.Drawing.Color.Gray
+        Me.txt_FormNo.Enabled = False
+        Me.txt_FormNo.Font = New System.Drawing.Font("宋体", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.txt_FormNo.Location = New System.Drawing.Point(1201, 99)
+        Me.txt_FormNo.Name = "txt_FormNo"
+        Me.txt_FormNo.p_AutoTab = True
+        Me.txt_FormNo.p_decimal = 3
+        Me.txt_FormNo.p_oldtext = ""
+        Me.txt_FormNo.p_RemoveZeros = True
+        Me.txt_FormNo.P_ValueType = ""
+        Me.txt_FormNo.ReadOnly = True
+        Me.txt_FormNo.Size = New System.Drawing.Size(129, 22)
+        Me.txt_FormNo.TabIndex = 27
+        '
+        'Grid1
+        '
+        Me.Grid1.AllowUserToAddRows = False
+        Me.Grid1.AllowUserToDeleteRows = False
+        Me.Grid1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Grid1.AutoGenerateColumns = False
+        Me.Grid1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.Grid1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DyeCodeDataGridViewTextBoxColumn, Me.DyeModelDataGridViewTextBoxColumn, Me.DyeNameDataGridViewTextBoxColumn, Me.DyeUnitsDataGridViewTextBoxColumn, Me.BasicQytDataGridViewTextBoxColumn, Me.ActualQytDataGridViewTextBoxColumn, Me.col_Step, Me.col_DyeCategory})
+        Me.Grid1.DataSource = Me.ProcStep12BindingSource
+        Me.Grid1.Location = New System.Drawing.Point(29, 172)
+        Me.Grid1.Name = "Grid1"
+        Me.Grid1.NextColNotReadonly = False
+        Me.Grid1.P_columncount = 6
+        Me.Grid1.p_RemoveZeros = True
+        Me.Grid1.p_rowcount = 0
+        Me.Grid1.PassEnterToNextCol = False
+        Me.Grid1.RowTemplate.Height = 23
+        Me.Grid1.Size = New System.Drawing.Size(1309, 442)
+        Me.Grid1.TabIndex = 32
+        '
+        'col_Step
+        '
+        Me.col_Step.DataPropertyName = "Step"
+        Me.col_Step.HeaderText = "Step"
+        Me.col_Step.Name = "col_Step"
+        Me.col_Step.ReadOnly = True
+        Me.col_Step.Visible = False
+        '
+        'col_DyeCategory
+        '
+        Me.col_DyeCategory.DataPropertyName = "DyeCategory"
+        Me.col_DyeCategory.HeaderText = "DyeCategory"
+        Me.col_DyeCategory.Name = "col_DyeCategory"
+        Me.col_DyeCategory.Visible = False
+        '
+        'LineX2
+        '
+        Me.LineX2.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.LineX2.Location = New System.Drawing.Point(4, 132)
+        Me.LineX2.Name = "LineX2"
+        Me.LineX2.Size = New System.Drawing.Size(1340, 3)
+        Me.LineX2.TabIndex = 28
+        '
+        'Button5
+        '
+        Me.Button5.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Button5.Location = New System.Drawing.Point(1263, 620)
+        Me.Button5.Name = "Button5"
+        Me.Button5.Size = New System.Drawing.Size(75, 32)
+        Me.Button5.TabIndex = 36
+        Me.Button5.Text = "关闭(&Q)"
+        Me.Button5.UseVisualStyleBackColor = True
+        '
+        'btn_Save
+        '
+        Me.btn_Save.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btn_Save.Location = New System.Drawing.Point(1101, 620)
+        Me.btn_Save.Name = "btn_Save"
+        Me.btn_Save.Size = New System.Drawing.Size(75, 32)
+        Me.btn_Save.TabIndex = 34
+        Me.btn_Save.Text = "提交(&T)"
+        Me.btn_Save.UseVisualStyleBackColor = True
+        '
+        'btn_SearchColorNo
+        '
+        Me.btn_SearchColorNo.BackColor = System.Drawing.Color.Yellow
+        Me.btn_SearchColorNo.Location = New System.Drawing.Point(153, 64)
+        Me.btn_SearchColorNo.Name = "btn_SearchColorNo"
+        Me.btn_SearchColorNo.Size = New System.Drawing.Size(31, 28)
+        Me.btn_SearchColorNo.TabIndex = 1
+        Me.btn_SearchColorNo.TabStop = False
+        Me.btn_SearchColorNo.Text = "..."
+        Me.btn_SearchColorNo.UseVisualStyleBackColor = False
+        '
+        'Label22
+        '
+        Me.Label22.AutoSize = True
+        Me.Label22.Location = New System.Drawing.Point(923, 76)
+        Me.Label22.Name = "Label22"
+        Me.Label22.Size = New System.Drawing.Size(29, 12)
+        Me.Label22.TabIndex = 9
+        Me.Label22.Text = "重量"
+        '
+        'txt_weight
+        '
+        Me.txt_weight.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.txt_weight.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ProcessBindingSource, "weight", True))
+        Me.txt_weight.DisabledForeColor = System.Drawing.Color.Gray
+        Me.txt_weight.Enabled = False
+        Me.txt_weight.Font = New System.Drawing.Font("宋体", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.txt_weight.Location = New System.Drawing.Point(955, 71)
+        Me.txt_weight.Name = "txt_weight"
+        Me.txt_weight.p_AutoTab = True
+        Me.txt_weight.p_decimal = 2
+        Me.txt_weight.p_oldtext = ""
+        Me.txt_weight.p_RemoveZeros = True
+        Me.txt_weight.P_ValueType = "N"
+        Me.txt_weight.Size = New System.Drawing.Size(60, 22)
+        Me.txt_weight.TabIndex = 10
+        '
+        'Label25
+        '
+        Me.Label25.AutoSize = True
+        Me.Label25.Location = New System.Drawing.Point(1030, 75)
+        Me.Label25.Name = "Label25"
+        Me.Label25.Size = New System.Drawing.Size(29, 12)
+        Me.Label25.TabIndex = 11
+        Me.Label25.Text = "件数"
+        '
+        'txt_pieces
+        '
+        Me.txt_pieces.CausesValidation = False
+        Me.txt_pieces.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ProcessBindingSource, "Pieces", True))
+        Me.txt_pieces.DisabledForeColor = System.Drawing.Color.Gray
+        Me.txt_pieces.Enabled = False
+        Me.txt_pieces.Font = New System.Drawing.Font("宋体", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.txt_pieces.Location = New System.Drawing.Point(1062, 71)
+        Me.txt_pieces.Name = "txt_pieces"
+        Me.txt_pieces.p_AutoTab = True
+        Me.txt_pieces.p_decimal = 3
+        Me.txt_pieces.p_oldtext = ""
+        Me.txt_pieces.p_RemoveZeros = True
+        Me.txt_pieces.P_ValueType = "I"
+        Me.txt_pieces.Size = New System.Drawing.Size(60, 22)
+        Me.txt_pieces.TabIndex = 12
+        '
+        'Button6
+        '
+        Me.Button6.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Button6.Location = New System.Drawing.Point(1182, 620)
+        Me.Button6.Name = "Button6"
+        Me.Button6.Size = New System.Drawing.Size(75, 32)
+        Me.Button6.TabIndex = 35
+        Me.Button6.Text = "打印预览"
+        Me.Button6.UseVisualStyleBackColor = True
+        '
+        'CheckBox1
+        '
+        Me.CheckBox1.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.CheckBox1.AutoSize = True
+        Me.CheckBox1.Location = New System.Drawing.Point(990, 631)
+        Me.CheckBox1.Name = "CheckBox1"
+        Me.CheckBox1.Size = New System.Drawing.Size(84, 16)
+        Me.CheckBox1.TabIndex = 33
+        Me.CheckBox1.Text = "提交后打印"
+        Me.CheckBox1.UseVisualStyleBackColor = True
+        '
+        'Label14
+        '
+        Me.Label14.AutoSize = True
+        Me.Label14.Location = New System.Drawing.Point(35, 149)
+        Me.Label14.Name = "Label14"
+        Me.Label14.Size = New System.Drawing.Size(29, 12)
+        Me.Label14.TabIndex = 28
+        Me.Label14.Text = "水比"
+        '
+        'txt_WaterRatio
+        '
+        Me.txt_WaterRatio.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.txt_WaterRatio.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ProcessBindingSource, "WaterRatio", True))
+        Me.txt_WaterRatio.DisabledForeColor = System.Drawing.Color.Gray
+        Me.txt_WaterRatio.Enabled = False
+        Me.txt_WaterRatio.Font = New System.Drawing.Font("宋体", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.txt_WaterRatio.Location = New System.Drawing.Point(67, 144)
+        Me.txt_WaterRatio.Name = "txt_WaterRatio"
+        Me.txt_WaterRatio.p_AutoTab = True
+        Me.txt_WaterRatio.p_decimal = 2
+        Me.txt_WaterRatio.p_oldtext = ""
+        Me.txt_WaterRatio.p_RemoveZeros = True
+        Me.txt_WaterRatio.P_ValueType = "N"
+        Me.txt_WaterRatio.Size = New System.Drawing.Size(60, 22)
+        Me.txt_WaterRatio.TabIndex = 29
+        '
+        'Label15
+        '
+        Me.Label15.AutoSize = True
+        Me.Label15.Location = New System.Drawing.Point(158, 149)
+        Me.Label15.Name = "Label15"
+        Me.Label15.Size = New System.Drawing.Size(29, 12)
+        Me.Label15.TabIndex = 30
+        Me.Label15.Text = "水量"
+        '
+        'txt_WaterQty
+        '
+        Me.txt_WaterQty.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ProcessBindingSource, "WaterQty", True))
+        Me.txt_WaterQty.DisabledForeColor = System.Drawing.Color.Gray
+        Me.txt_WaterQty.Font = New System.Drawing.Font("宋体", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.txt_WaterQty.Location = New System.Drawing.Point(202, 144)
+        Me.txt_WaterQty.Name = "txt_WaterQty"
+        Me.txt_WaterQty.p_AutoTab = True
+        Me.txt_WaterQty.p_decimal = 3
+        Me.txt_WaterQty.p_oldtext = ""
+        Me.txt_WaterQty.p_RemoveZeros = True
+        Me.txt_WaterQty.P_ValueType = ""
+        Me.txt_WaterQty.ReadOnly = True
+        Me.txt_WaterQty.Size = New System.Drawing.Size(110, 22)
+        Me.txt_WaterQty.TabIndex = 31
+        '
+        'Label16
+        '
+        Me.Label16.AutoSize = True
+        Me.Label16.Location = New System.Drawing.Point(327, 149)
+        Me.Label16.Name = "Label16"
+        Me.Label16.Size = New System.Drawing.Size(77, 12)
+        Me.Label16.TabIndex = 140
+        Me.Label16.Text = "（水量凑10）"
+        Me.Label16.Visible = False
+        '
+        'Button1
+        '
+        Me.Button1.Location = New System.Drawing.Point(471, 65)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(35, 28)
+        Me.Button1.TabIndex = 141
+        Me.Button1.Text = "..."
+        Me.Button1.UseVisualStyleBackColor = True
+        '
+        'CheckBox2
+        '
+        Me.CheckBox2.AutoSize = True
+        Me.CheckBox2.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ProcessBindingSource, "isNotTotal", True))
+        Me.CheckBox2.ForeColor = System.Drawing.Color.Maroon
+        Me.CheckBox2.Location = New System.Drawing.Point(1252, 144)
+        Me.CheckBox2.Name = "CheckBox2"
+        Me.CheckBox2.Size = New System.Drawing.Size(84, 16)
+        Me.CheckBox2.TabIndex = 142
+        Me.CheckBox2.Text = "不计入产量"
+        Me.CheckBox2.UseVisualStyleBackColor = True
+        '
+        'ProcessBindingSource
+        '
+        Me.ProcessBindingSource.DataMember = "Process"
+        Me.ProcessBindingSource.DataSource = Me.DyeDb
+        '
+        'DyeDb
+        '
+        Me.DyeDb.DataSetName = "DyeDb"
+        Me.DyeDb.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'DyeCodeDataGridViewTextBoxColumn
+        '
+        Me.DyeCodeDataGridViewTextBoxColumn.DataPropertyName = "DyeCode"
+        DataGridViewCellStyle1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.DyeCodeDataGridViewTextBoxColumn.DefaultCellStyle = DataGridViewCellStyle1
+        Me.DyeCodeDataGridViewTextBoxColumn.HeaderText = "染料编号"
+        Me.DyeCodeDataGridViewTextBoxColumn.Name = "DyeCodeDataGridViewTextBoxColumn"
+        Me.DyeCodeDataGridViewTextBoxColumn.ReadOnly = True
+        Me.DyeCodeDataGridViewTextBoxColumn.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.DyeCodeDataGridViewTextBoxColumn.Width = 80
+        '
+        'DyeModelDataGridViewTextBoxColumn
+        '
+        Me.DyeModelDataGridViewTextBoxColumn.DataPropertyName = "DyeModel"
+        DataGridViewCellStyle2.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.DyeModelDataGridViewTextBoxColumn.DefaultCellStyle = DataGridViewCellStyle2
+        Me.DyeModelDataGridViewTextBoxColumn.HeaderText = "型号"
+        Me.DyeModelDataGridViewTextBoxColumn.Name = "DyeModelDataGridViewTextBoxColumn"
+        Me.DyeModelDataGridViewTextBoxColumn.ReadOnly = True
+        Me.DyeModelDataGridViewTextBoxColumn.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        '
+        'DyeNameDataGridViewTextBoxColumn
+        '
+        Me.DyeNameDataGridViewTextBoxColumn.DataPropertyName = "DyeName"
+        DataGridViewCellStyle4.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.DyeNameDataGridViewTextBoxColumn.DefaultCellStyle = DataGridViewCellStyle4
+        Me.DyeNameDataGridViewTextBoxColumn.HeaderText = "名称"
+        Me.DyeNameDataGridViewTextBoxColumn.Name = "DyeNameDataGridViewTextBoxColumn"
+        Me.DyeNameDataGridViewTextBoxColumn.ReadOnly = True
+        Me.DyeNameDataGridViewTextBoxColumn.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.DyeNameDataGridViewTextBoxColumn.Width = 220
+        '
+        'DyeUnitsDataGridViewTextBoxColumn
+        '
+        Me.DyeUnitsDataGridViewTextBoxColumn.DataPropertyName = "DyeUnits"
+        DataGridViewCellStyle5.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.DyeUnitsDataGridViewTextBoxColumn.DefaultCellStyle = DataGridViewCellStyle5
+        Me.DyeUnitsDataGridViewTextBoxColumn.HeaderText = "单位"
+        Me.DyeUnitsDataGridViewTextBoxColumn.Name = "DyeUnitsDataGridViewTextBoxColumn"
+        Me.DyeUnitsDataGridViewTextBoxColumn.ReadOnly = True
+        Me.DyeUnitsDataGridViewTextBoxColumn.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.DyeUnitsDataGridViewTextBoxColumn.Width = 50
+        '
+        'BasicQytDataGridViewTextBoxColumn
+        '
+        Me.BasicQytDataGridViewTextBoxColumn.DataPropertyName = "BasicQyt"
+        DataGridViewCellStyle6.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        DataGridViewCellStyle6.Format = "N6"
+        DataGridViewCellStyle6.NullValue = Nothing
+        Me.BasicQytDataGridViewTextBoxColumn.DefaultCellStyle = DataGridViewCellStyle6
+        Me.BasicQytDataGridViewTextBoxColumn.HeaderText = "配方用量"
+        Me.BasicQytDataGridViewTextBoxColumn.Name = "BasicQytDataGridViewTextBoxColumn"
+        Me.BasicQytDataGridViewTextBoxColumn.ReadOnly = True
+        Me.BasicQytDataGridViewTextBoxColumn.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        '
+        'ActualQytDataGridViewTextBoxColumn
+        '
+        Me.ActualQytDataGridViewTextBoxColumn.DataPropertyName = "ActualQyt"
+        DataGridViewCellStyle7.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        DataGridViewCellStyle7.Format = "N6"
+        DataGridViewCellStyle7.NullValue = Nothing
+        Me.ActualQytDataGridViewTextBoxColumn.DefaultCellStyle = DataGridViewCellStyle7
+        Me.ActualQytDataGridViewTextBoxColumn.HeaderText = "生产用量"
+        Me.ActualQytDataGridViewTextBoxColumn.Name = "ActualQytDataGridViewTextBoxColumn"
+        Me.ActualQytDataGridViewTextBoxColumn.ReadOnly = True
+        Me.ActualQytDataGridViewTextBoxColumn.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        '
+        'ProcStep12BindingSource
+        '
+        Me.ProcStep12BindingSource.DataMember = "ProcStep12"
+        Me.ProcStep12BindingSource.DataSource = Me.DyeDb
+        '
+        'ProcessTableAdapter
+        '
+        Me.ProcessTableAdapter.ClearBeforeFill = True
+        '
+        'ProcStep12TableAdapter
+        '
+        Me.ProcStep12TableAdapter.ClearBeforeFill = True
+        '
+        'Process_Add
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(1350, 661)
+        Me.Controls.Add(Me.CheckBox2)
+        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.Label16)
+        Me.Controls.Add(Me.Label15)
+        Me.Controls.Add(Me.txt_WaterQty)
+        Me.Controls.Add(Me.Label14)
+        Me.Controls.Add(Me.txt_WaterRatio)
+        Me.Controls.Add(Me.CheckBox1)
+        Me.Controls.Add(Me.Grid1)
+        Me.Controls.Add(Me.Button6)
+        Me.Controls.Add(Me.Label25)
+        Me.Controls.Add(Me.txt_pieces)
+        Me.Controls.Add(Me.Label22)
+        Me.Controls.Add(Me.txt_weight)
+        Me.Controls.Add(Me.btn_SearchColorNo)
+        Me.Controls.Add(Me.Button5)
+        Me.Controls.Add(Me.btn_Save)
+        Me.Controls.Add(Me.LineX2)
+        Me.Controls.Add(Me.txt_FormNo)
+        Me.Controls.Add(Me.Label13)
+        Me.Controls.Add(Me.DatePicker)
+        Me.Controls.Add(Me.Label12)
+        Me.Controls.Add(Me.ComboBox1)
+        Me.Controls.Add(Me.Label11)
+        Me.Controls.Add(Me.Label10)
+        Me.Controls.Add(Me.txt_MachineNo)
+        Me.Controls.Add(Me.btn_ProdName)
+        Me.Controls.Add(Me.Label8)
+        Me.Controls.Add(Me.txt_ProdName)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.txt_DyeLotNo)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.txt_ColorNo)
+        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.txt_cuscode)
+        Me.Controls.Add(Me.txt_cusname)
+        Me.Controls.Add(Me.Label5)
+        Me.Controls.Add(Me.txt_matcode)
+        Me.Controls.Add(Me.txt_matname)
+        Me.Controls.Add(Me.Label6)
+        Me.Controls.Add(Me.txt_prodcolor)
+        Me.Controls.Add(Me.Label7)
+        Me.Controls.Add(Me.txt_remarks)
+        Me.Controls.Add(Me.LineX1)
+        Me.Controls.Add(Me.Panel12)
+        Me.Name = "Process_Add"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.Text = "新增工艺单"
+        Me.Panel12.ResumeLayout(False)
+        CType(Me.Grid1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ProcessBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DyeDb, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ProcStep12BindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents LineX1 As TClass.lineX
+    Friend WithEvents Panel12 As System.Windows.Forms.Panel
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents txt_ColorNo As TClass.text
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents txt_cuscode As TClass.text
+    Friend WithEvents txt_cusname As TClass.text
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents txt_matcode As TClass.text
+    Friend WithEvents txt_matname As TClass.text
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents txt_prodcolor As TClass.text
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents txt_remarks As TClass.text
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents txt_DyeLotNo As TClass.text
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents txt_ProdName As TClass.text
+    Friend WithEvents btn_ProdName As System.Windows.Forms.Button
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents txt_MachineNo As TClass.text
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents DatePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents txt_FormNo As TClass.text
+    Friend WithEvents Grid1 As TClass.grid
+    Friend WithEvents LineX2 As TClass.lineX
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents btn_Save As System.Windows.Forms.Button
+    Friend WithEvents DyeDb As TieDye.DyeDb
+    Friend WithEvents ProcessBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ProcessTableAdapter As TieDye.DyeDbTableAdapters.ProcessTableAdapter
+    Friend WithEvents ProcStep12BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ProcStep12TableAdapter As TieDye.DyeDbTableAdapters.ProcStep12TableAdapter
+    Friend WithEvents btn_SearchColorNo As System.Windows.Forms.Button
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents txt_weight As TClass.text
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents txt_pieces As TClass.text
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents DyeCodeDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DyeModelDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DyeNameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DyeUnitsDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents BasicQytDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ActualQytDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents col_Step As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents col_DyeCategory As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents txt_WaterRatio As TClass.text
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents txt_WaterQty As TClass.text
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+End Class
