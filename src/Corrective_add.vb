@@ -122,7 +122,7 @@ Public Class Corrective_add
             ' Exactly one match is used directly. None or several open a picker instead.
             If num = 1 Then
             ElseIf StepX = 0 Then
-                Dim f As New Auxiliary
+                Dim f As New DyeStuff2
                 f.Text1.Text = Deycode
                 f.ShowDialog()
                 If f.DialogResult = Windows.Forms.DialogResult.OK Then
@@ -438,7 +438,7 @@ Public Class Corrective_add
 
     Private Sub Grid1_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles Grid1.CellDoubleClick
         Dim oldDyecode As String = ""
-        Dim f As New Auxiliary
+        Dim f As New DyeStuff2
         If Grid1.AllowUserToAddRows AndAlso Grid1.SelectedCells.Count > 0 AndAlso Grid1.RowCount - 1 = Grid1.SelectedCells.Item(0).RowIndex And Grid1.SelectedCells.Item(0).ColumnIndex = 0 Then
         ElseIf Grid1.Columns(e.ColumnIndex).Name = "col_code1" Then
             oldDyecode = isnull(Grid1.CurrentCell.Value, "")

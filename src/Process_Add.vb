@@ -4,7 +4,7 @@ Public Class Process_Add
     Public Property ProcID As Integer
     Private Property OldValue As String
     Private Sub Process_Add_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        addlog(Me.Text, "打开")
+        addlog(Me.Text, "打开", "")
         If SysOptionTB.Rows(0).Item("o1") Then
             Label16.Visible = True
         Else
@@ -359,7 +359,7 @@ Public Class Process_Add
     End Sub
 
     Private Sub Process_Add_Closed(sender As Object, e As System.EventArgs) Handles MyBase.Closed
-        addlog(Me.Text, "关闭")
+        addlog(Me.Text, "关闭", "")
     End Sub
 
     Private Sub txt_ColorNo_Validated(sender As Object, e As EventArgs) Handles txt_ColorNo.Validated

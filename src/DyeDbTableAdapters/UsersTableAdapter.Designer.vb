@@ -117,6 +117,63 @@ Namespace DyeDbTableAdapters
                 Me._clearBeforeFill = value
             End Set
         End Property
+        
+        Private Sub InitAdapter()
+            Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter()
+            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
+            tableMapping.SourceTable = "Table"
+            tableMapping.DataSetTable = "Users"
+            ' The typed Users table's columns in their order: UserID, UserCode, UserName, pwd, then the
+            ' bit columns a1 to o9. Insert and Update fill their parameters by position, so the
+            ' parameters are added in the same order: Insert takes every column but UserID; Update
+            ' takes every column but UserID and UserCode, then UserID for the WHERE.
+            Dim cols As New List(Of String)
+            For Each col As Global.System.Data.DataColumn In New DyeDb.UsersDataTable().Columns
+                tableMapping.ColumnMappings.Add(col.ColumnName, col.ColumnName)
+                If (col.ColumnName <> "UserID") Then cols.Add(col.ColumnName)
+            Next
+            Me._adapter.TableMappings.Add(tableMapping)
+            Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
+            Me._adapter.InsertCommand.Connection = Me.Connection
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO Users (" & String.Join(", ", cols) & ") VALUES (@" & String.Join(", @", cols) & ")"
+            Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
+            For Each c As String In cols
+                Me._adapter.InsertCommand.Parameters.Add(UsersParameter(c))
+            Next
+            cols.Remove("UserCode")
+            Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
+            Me._adapter.UpdateCommand.Connection = Me.Connection
+            Me._adapter.UpdateCommand.CommandText = "UPDATE  Users SET " & String.Join(", ", cols.Select(Function(c) c & " = @" & c)) & " WHERE (UserID = @UserID)"
+            Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
+            For Each c As String In cols
+                Me._adapter.UpdateCommand.Parameters.Add(UsersParameter(c))
+            Next
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@UserID", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, 0, 0, "UserID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+        End Sub
+        
+        Private Shared Function UsersParameter(ByVal name As String) As Global.System.Data.SqlClient.SqlParameter
+            Select Case name
+                Case "UserCode", "UserName"
+                    Return New Global.System.Data.SqlClient.SqlParameter("@" & name, Global.System.Data.SqlDbType.NVarChar, 30, Global.System.Data.ParameterDirection.Input, 0, 0, name, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", "")
+                Case "pwd"
+                    Return New Global.System.Data.SqlClient.SqlParameter("@pwd", Global.System.Data.SqlDbType.NVarChar, 100, Global.System.Data.ParameterDirection.Input, 0, 0, name, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", "")
+                Case Else
+                    Return New Global.System.Data.SqlClient.SqlParameter("@" & name, Global.System.Data.SqlDbType.Bit, 1, Global.System.Data.ParameterDirection.Input, 0, 0, name, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", "")
+            End Select
+        End Function
+        
+        Private Sub InitConnection()
+            Me._connection = New Global.System.Data.SqlClient.SqlConnection()
+            Me._connection.ConnectionString = Global.TieDye.My.MySettings.Default.cnnstring
+        End Sub
+        
+        Private Sub InitCommandCollection()
+            Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
+            Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
+            Me._commandCollection(0).Connection = Me.Connection
+            Me._commandCollection(0).CommandText = "SELECT   " & String.Join(", ", New DyeDb.UsersDataTable().Columns.Cast(Of Global.System.Data.DataColumn).Select(Function(c) c.ColumnName)) & " FROM Users"
+            Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
+        End Sub
     End Class
     
 End Namespace

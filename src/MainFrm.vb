@@ -1,0 +1,15 @@
+Public Class MainFrm
+
+    Private Sub MainFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' An unregistered copy says so in the title until About registers it.
+        Me.Text = My.Application.Info.ProductName & IIf(isReged(), "", " (未注册)")
+        addlog(Me.Text, "打开", "")
+    End Sub
+
+    Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
+        ' The tab names the screen's form: selecting it brings that screen to the front.
+        If TabControl1.SelectedTab Is Nothing Then Exit Sub
+        Dim frm As Form = Application.OpenForms(TabControl1.SelectedTab.Name)
+        If frm IsNot Nothing AndAlso Not frm.ContainsFocus Then frm.Activate()
+    End Sub
+End Class

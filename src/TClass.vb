@@ -1,0 +1,220 @@
+Namespace TClass
+
+    ''' <summary>
+    ''' TextBox of the forms. P_ValueType "" takes any text, "I" digits only, "N" digits with one
+    ''' point and at most p_decimal places. On leaving, an "I"/"N" box is tidied: "" if not a number,
+    ''' else rounded to p_decimal places (p_RemoveZeros drops trailing zeros). p_AutoTab: Enter moves
+    ''' to the next control. p_oldtext holds the text the box had when it got the focus.
+    ''' </summary>
+    Public Class text
+        Inherits TextBox
+        Public Property P_ValueType As String = ""
+        Public Property p_decimal As Short = 2
+        Public Property p_RemoveZeros As Boolean
+        Public Property p_AutoTab As Boolean = True
+        Public Property p_oldtext As String = ""
+        Private _DisabledForeColor As Color = Color.Gray
+
+        Public Property DisabledForeColor As Color
+            Get
+                Return _DisabledForeColor
+            End Get
+            Set(value As Color)
+                _DisabledForeColor = value
+                cover.Invalidate()
+            End Set
+        End Property
+
+        Private Function IsValidValue(ByVal s As String) As Boolean
+            Select Case UCase(P_ValueType)
+                Case "I"
+                    Return System.Text.RegularExpressions.Regex.IsMatch(s, "^\d*$")
+                Case "N"
+                    Return System.Text.RegularExpressions.Regex.IsMatch(s, "^\d*" & IIf(p_decimal > 0, "(\.\d{0," & p_decimal & "})?", "") & "$")
+            End Select
+            Return True
+        End Function
+
+        Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
+            If Not Char.IsControl(e.KeyChar) AndAlso Not IsValidValue(Text.Remove(SelectionStart, SelectionLength).Insert(SelectionStart, e.KeyChar)) Then e.Handled = True
+            MyBase.OnKeyPress(e)
+        End Sub
+
+        Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
+            MyBase.OnKeyDown(e)
+            If p_AutoTab AndAlso Not e.Handled AndAlso e.KeyData = Keys.Enter AndAlso Focused AndAlso FindForm() IsNot Nothing Then
+                FindForm.SelectNextControl(Me, True, True, True, True)
+                e.Handled = True
+                e.SuppressKeyPress = True
+            End If
+        End Sub
+
+        Protected Overrides Sub OnEnter(e As EventArgs)
+            p_oldtext = Text
+            MyBase.OnEnter(e)
+        End Sub
+
+        Protected Overrides Sub OnLeave(e As EventArgs)
+            Dim t As String = UCase(P_ValueType)
+            If (t = "I" Or t = "N") AndAlso Text <> "" Then
+                If Not IsNumeric(Text) Then
+                    Text = ""
+                ElseIf t = "I" Then
+                    Text = CLng(Text).ToString
+                Else
+                    Dim s As String = Math.Round(CDec(Text), p_decimal).ToString("F" & p_decimal)
+                    If p_RemoveZeros AndAlso s.Contains(".") Then s = s.TrimEnd("0"c).TrimEnd("."c)
+                    Text = s
+                End If
+            End If
+            MyBase.OnLeave(e)
+        End Sub
+
+        ' While disabled, a cover over the box shows the text in DisabledForeColor (Mono and Windows
+        ' both paint a disabled TextBox's text in their own grey).
+        Private ReadOnly cover As New DisabledCover With {.Dock = DockStyle.Fill, .Visible = False}
+
+        Public Sub New()
+            Controls.Add(cover)
+        End Sub
+
+        Protected Overrides Sub OnEnabledChanged(e As EventArgs)
+            cover.Visible = Not Enabled
+            cover.Invalidate()
+            MyBase.OnEnabledChanged(e)
+        End Sub
+
+        Protected Overrides Sub OnTextChanged(e As EventArgs)
+            cover.Invalidate()
+            MyBase.OnTextChanged(e)
+        End Sub
+
+        Private Class DisabledCover
+            Inherits Control
+            Protected Overrides Sub OnPaint(e As PaintEventArgs)
+                Dim t As text = Parent
+                Dim bc As Color = IIf(t.BackColor = SystemColors.Window, SystemColors.Control, t.BackColor)
+                Dim f As TextFormatFlags = TextFormatFlags.TextBoxControl
+                If t.TextAlign = HorizontalAlignment.Right Then f = f Or TextFormatFlags.Right
+                If t.TextAlign = HorizontalAlignment.Center Then f = f Or TextFormatFlags.HorizontalCenter
+                e.Graphics.Clear(bc)
+                TextRenderer.DrawText(e.Graphics, t.Text, t.Font, ClientRectangle, t.DisabledForeColor, bc, f)
+            End Sub
+        End Class
+    End Class
+
+    ''' <summary>
+    ''' DataGridView of the forms. p_displayrownum draws 1, 2, 3... in the row headers; p_RemoveZeros
+    ''' shows numbers without trailing zeros; p_NotSortable makes the columns it finds unsortable.
+    ''' PassEnterToNextCol: Enter moves to the next visible column (after the last, to the first of the
+    ''' next row); with NextColNotReadonly read-only cells are passed over (not in a read-only grid).
+    ''' p_rowcount and P_columncount only keep what the designer set.
+    ''' </summary>
+    Public Class grid
+        Inherits DataGridView
+        Public Property p_displayrownum As Boolean
+        Public Property p_RemoveZeros As Boolean
+        Public Property PassEnterToNextCol As Boolean = True
+        Public Property NextColNotReadonly As Boolean = True
+        Public Property p_rowcount As Integer
+        Public Property P_columncount As Integer
+        Private _NotSortable As Boolean
+
+        Public Property p_NotSortable As Boolean
+            Get
+                Return _NotSortable
+            End Get
+            Set(value As Boolean)
+                _NotSortable = value
+                If value Then
+                    For Each c As DataGridViewColumn In Columns
+                        c.SortMode = DataGridViewColumnSortMode.NotSortable
+                    Next
+                End If
+            End Set
+        End Property
+
+        Protected Overrides Sub OnRowPostPaint(e As DataGridViewRowPostPaintEventArgs)
+            MyBase.OnRowPostPaint(e)
+            If p_displayrownum AndAlso RowHeadersVisible AndAlso e.RowIndex >= 0 Then
+                TextRenderer.DrawText(e.Graphics, (e.RowIndex + 1).ToString, RowHeadersDefaultCellStyle.Font,
+                                      New Rectangle(e.RowBounds.Left, e.RowBounds.Top, RowHeadersWidth - 4, e.RowBounds.Height),
+                                      RowHeadersDefaultCellStyle.ForeColor, TextFormatFlags.VerticalCenter Or TextFormatFlags.Right)
+            End If
+        End Sub
+
+        Protected Overrides Sub OnCellFormatting(e As DataGridViewCellFormattingEventArgs)
+            MyBase.OnCellFormatting(e)
+            If p_RemoveZeros AndAlso Not e.FormattingApplied AndAlso (TypeOf e.Value Is Decimal OrElse TypeOf e.Value Is Double OrElse TypeOf e.Value Is Single) Then
+                Dim s As String = CType(e.Value, IFormattable).ToString(e.CellStyle.Format, e.CellStyle.FormatProvider)
+                If s.Contains(".") Then s = s.TrimEnd("0"c).TrimEnd("."c)
+                e.Value = s
+                e.FormattingApplied = True
+            End If
+        End Sub
+
+        Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
+            If PassEnterToNextCol AndAlso keyData = Keys.Enter AndAlso MoveToNextCol() Then Return True
+            Return MyBase.ProcessDialogKey(keyData)
+        End Function
+
+        Protected Overrides Function ProcessDataGridViewKey(e As KeyEventArgs) As Boolean
+            If PassEnterToNextCol AndAlso e.KeyData = Keys.Enter AndAlso MoveToNextCol() Then Return True
+            Return MyBase.ProcessDataGridViewKey(e)
+        End Function
+
+        ' Under Mono, Enter in the cell editor stays in the editor; it is handed to the grid here.
+        Protected Overrides Sub OnEditingControlShowing(e As DataGridViewEditingControlShowingEventArgs)
+            RemoveHandler e.Control.KeyDown, AddressOf Editor_KeyDown
+            AddHandler e.Control.KeyDown, AddressOf Editor_KeyDown
+            MyBase.OnEditingControlShowing(e)
+        End Sub
+
+        Private Sub Editor_KeyDown(sender As Object, e As KeyEventArgs)
+            If e.KeyData = Keys.Enter AndAlso ProcessDataGridViewKey(New KeyEventArgs(Keys.Enter)) Then
+                e.Handled = True
+                e.SuppressKeyPress = True
+            End If
+        End Sub
+
+        ' Steps cell by cell, so CellEnter handlers that change ReadOnly are seen before a cell is passed over.
+        Private Function MoveToNextCol() As Boolean
+            If CurrentCell Is Nothing Then Return False
+            If IsCurrentCellInEditMode AndAlso Not EndEdit() Then Return True
+            Dim cols = Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).ToList
+            Do
+                Dim old As DataGridViewCell = CurrentCell
+                Dim i As Integer = cols.IndexOf(old.OwningColumn) + 1, r As Integer = old.RowIndex
+                If i >= cols.Count Then
+                    i = 0
+                    Do : r += 1 : Loop While r < RowCount AndAlso Not Rows(r).Visible
+                    If r >= RowCount Then Return True
+                End If
+                CurrentCell = Rows(r).Cells(cols(i).Index)
+                If CurrentCell Is old OrElse CurrentCell Is Nothing Then Return True
+            Loop While NextColNotReadonly AndAlso Not [ReadOnly] AndAlso CurrentCell.ReadOnly
+            Return True
+        End Function
+    End Class
+
+    ''' <summary>A horizontal etched line across the control.</summary>
+    Public Class lineX
+        Inherits Control
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            Dim y As Integer = (Height - 2) \ 2
+            e.Graphics.DrawLine(SystemPens.ControlDark, 0, y, Width, y)
+            e.Graphics.DrawLine(SystemPens.ControlLightLight, 0, y + 1, Width, y + 1)
+        End Sub
+    End Class
+
+    ''' <summary>A vertical etched line down the middle of the control.</summary>
+    Public Class lineY
+        Inherits Control
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            Dim x As Integer = (Width - 2) \ 2
+            e.Graphics.DrawLine(SystemPens.ControlDark, x, 0, x, Height)
+            e.Graphics.DrawLine(SystemPens.ControlLightLight, x + 1, 0, x + 1, Height)
+        End Sub
+    End Class
+
+End Namespace
