@@ -12,14 +12,18 @@ if [ -z "${DISPLAY:-}" ]; then
   export DISPLAY=:97
   sleep 1
 fi
+bash stubs/printer/setup.sh >/dev/null
+# TIEDYE_PORT runs the stand-in on another port, which the tests then name (several on a machine).
+port=${TIEDYE_PORT:-14330}
+[ -n "${TIEDYE_PORT:-}" ] && export TIEDYE_SQL="127.0.0.1,$port"
 db=$(mktemp -d)/TieDyeDb.db
-dotnet stubs/SqlServer/bin/SqlServer.dll --db "$db" --schema src/sql/TieDyeDb.sql >"$db.log" 2>&1 &
+dotnet stubs/SqlServer/bin/SqlServer.dll --db "$db" --schema src/sql/TieDyeDb.sql --port "$port" >"$db.log" 2>&1 &
 sql=$!
 for i in $(seq 1 60); do grep -q "ready" "$db.log" 2>/dev/null && break; sleep 0.5; done
 export MONO_IOMAP=all
 runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48)/xunit.console.exe
 cd tests/TieDye.Tests/bin
-mono "$runner" TieDye.Tests.dll -noshadow -parallel none -xml "$root/tests/results.xml" 2>&1 | tee "$root/tests/output.txt"
+mono "$runner" TieDye.Tests.dll -noshadow -parallel none -xml "$root/tests/results.xml" "$@" 2>&1 | tee "$root/tests/output.txt"
 cd "$root"
 kill $sql 2>/dev/null; [ -n "${xvfb:-}" ] && kill $xvfb 2>/dev/null
 total=$(grep -o 'total="[0-9]*"' tests/results.xml | head -1 | grep -o '[0-9]*')
