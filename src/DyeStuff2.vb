@@ -122,6 +122,8 @@ Public Class DyeStuff2
             Me.Text1.Text = rkfrm.Text1.Text
             addlog(Me.Text, "新增", "")
         End If
+        ' Disposed while this form still owns it: under Mono a finalized dialog whose owner is gone crashes.
+        rkfrm.Dispose()
         '新增完成焦点到当前查找行
         Me.Grid1.Focus()
     End Sub
@@ -160,6 +162,7 @@ Public Class DyeStuff2
             Me.DyestuffTableAdapter.FillAll(Me.DyeDb.Dyestuff)
             addlog(Me.Text, "新增", "")
         End If
+        setfrm.Dispose()
         Me.Grid1.Focus()
     End Sub
 

@@ -334,6 +334,7 @@ Partial Class pricesFrm_add
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScroll = True
         Me.ClientSize = New System.Drawing.Size(1284, 611)
         Me.Controls.Add(Me.Button3)
         Me.Controls.Add(Me.Button2)

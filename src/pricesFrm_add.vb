@@ -33,6 +33,8 @@ Public Class pricesFrm_add
         Next
 
         PricesTbvBindingSource.AddNew()
+        ' Mono's AddNew leaves Position where it was; the new row is the last one.
+        PricesTbvBindingSource.Position = PricesTbvBindingSource.Count - 1
 
         With PricesTbvBindingSource
             .Current("dyeid") = DyestuffBindingSource.Current("dyeid")
@@ -42,6 +44,10 @@ Public Class pricesFrm_add
             .Current("dyeunits") = DyestuffBindingSource.Current("dyeunits")
             .Current("prices") = 0.0
             .Current("dyetype") = DyestuffBindingSource.Current("CategoryName")
+            ' Mono's DataView raises ItemAdded again when a new row is committed and the grid then
+            ' shows it twice: commit now and rebuild the grid from the table.
+            .EndEdit()
+            .ResetBindings(False)
         End With
 
     End Sub
@@ -67,7 +73,7 @@ Public Class pricesFrm_add
 
         For Each dgr As DataGridViewRow In Grid2.Rows
             If dgr.Cells("col_prices").Value = 0 Then
-                MsgBox("第 " + dgr.Index.ToString + " 行没有输入单价，请检查", vbExclamation, "提示")
+                MsgBox("第 " + (dgr.Index + 1).ToString + " 行没有输入单价，请检查", vbExclamation, "提示")
                 Exit Sub
             End If
         Next
