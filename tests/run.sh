@@ -22,6 +22,7 @@ sql=$!
 for i in $(seq 1 60); do grep -q "ready" "$db.log" 2>/dev/null && break; sleep 0.5; done
 export MONO_IOMAP=all
 runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48)/xunit.console.exe
+rm -f tests/results.xml
 cd tests/TieDye.Tests/bin
 mono "$runner" TieDye.Tests.dll -noshadow -parallel none -xml "$root/tests/results.xml" "$@" 2>&1 | tee "$root/tests/output.txt"
 cd "$root"
