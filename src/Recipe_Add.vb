@@ -235,7 +235,8 @@ Public Class Recipe_Add
         End If
         Me.RecStep1BindingSource.RemoveCurrent()
         Dim R As Integer = 1
-        For Each dr As DataRow In Me.DyeDb.RecStep1.Rows
+        ' Renumbered in RowNo order, which the up and down buttons may have changed.
+        For Each dr As DataRow In Me.DyeDb.RecStep1.Select("", "RowNo")
             If dr.RowState = DataRowState.Deleted Then
             Else
                 dr("RowNO") = R
@@ -258,6 +259,8 @@ Public Class Recipe_Add
         Me.RecipeBindingSource.Current("cusname") = frm.CustomerBindingSource.Current("cusname")
         Me.RecipeBindingSource.Current("cusID") = frm.CustomerBindingSource.Current("cusID")
         Me.RecipeBindingSource.EndEdit()
+        ' Mono shows a changed row in the bound text boxes only after a reset.
+        Me.RecipeBindingSource.ResetBindings(False)
     End Sub
 
     Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
@@ -270,6 +273,7 @@ Public Class Recipe_Add
         Me.RecipeBindingSource.Current("matname") = isnull(frm.MaterialBindingSource.Current("matname"), "")
         Me.RecipeBindingSource.Current("MatID") = frm.MaterialBindingSource.Current("MatID")
         Me.RecipeBindingSource.EndEdit()
+        Me.RecipeBindingSource.ResetBindings(False)
     End Sub
 
     Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
@@ -281,6 +285,7 @@ Public Class Recipe_Add
         Me.RecipeBindingSource.Current("prodcolor") = frm.ProdColorBindingSource.Current("prodcolor")
         Me.RecipeBindingSource.Current("prodcolorID") = frm.ProdColorBindingSource.Current("ID")
         Me.RecipeBindingSource.EndEdit()
+        Me.RecipeBindingSource.ResetBindings(False)
     End Sub
 
     ''' <summary>

@@ -177,6 +177,108 @@ Namespace TClass
             End If
         End Sub
 
+        ' Mono's bound grid adds two list rows when the new row is entered and yet another once a cell
+        ' of it is committed. Here, as in .NET, entering the new row adds one list row (AddNew), which
+        ' becomes the current row; left untouched (or AllowUserToAddRows switched off), it is deleted.
+        Private adding As Boolean, added As DataRowView
+        Private Const Hidden = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+
+        ' The row count as .NET gives it: while the added row is still new, Mono's new row below it is
+        ' not counted (in .NET the added row is the new row until it is edited).
+        Public Shadows ReadOnly Property RowCount As Integer
+            Get
+                Return MyBase.RowCount - If(added IsNot Nothing AndAlso added.IsNew AndAlso NewRowIndex >= 0, 1, 0)
+            End Get
+        End Property
+
+        Protected Overrides Function SetCurrentCellAddressCore(columnIndex As Integer, rowIndex As Integer, setAnchorCellAddress As Boolean, validateCurrentCell As Boolean, throughMouseClick As Boolean) As Boolean
+            If adding Then Return False
+            Dim cm = If(DataSource Is Nothing OrElse BindingContext Is Nothing, Nothing, TryCast(BindingContext(DataSource, DataMember), CurrencyManager))
+            If cm IsNot Nothing AndAlso added IsNot Nothing AndAlso rowIndex >= 0 AndAlso rowIndex <> cm.Position Then
+                If Not MyBase.SetCurrentCellAddressCore(-1, -1, setAnchorCellAddress, validateCurrentCell, False) Then Return False
+                If DropAdded() AndAlso rowIndex > cm.Count Then rowIndex -= 1
+            End If
+            If cm Is Nothing OrElse rowIndex < 0 OrElse rowIndex <> NewRowIndex Then
+                Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+            End If
+            ' A move that comes before the grid has caught up with a refilled list is left out.
+            If rowIndex <> cm.Count OrElse Not MyBase.SetCurrentCellAddressCore(-1, -1, setAnchorCellAddress, validateCurrentCell, False) Then Return False
+            adding = True
+            Try
+                cm.AddNew()
+            Finally
+                adding = False
+            End Try
+            added = TryCast(cm.Current, DataRowView)
+            Return MyBase.SetCurrentCellAddressCore(columnIndex, cm.Position, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+        End Function
+
+        Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
+            If DataSource Is Nothing Then MyBase.OnUserAddedRow(e)
+        End Sub
+
+        Protected Overrides Sub OnAllowUserToAddRowsChanged(e As EventArgs)
+            MyBase.OnAllowUserToAddRowsChanged(e)
+            If Not AllowUserToAddRows AndAlso added IsNot Nothing AndAlso MyBase.SetCurrentCellAddressCore(-1, -1, True, False, False) Then DropAdded()
+        End Sub
+
+        ' Deletes the added row if it still holds only defaults.
+        Private Function DropAdded() As Boolean
+            Dim r = added
+            added = Nothing
+            If r Is Nothing OrElse r.Row.Table.Columns.Cast(Of DataColumn).Any(Function(c) Not c.AutoIncrement AndAlso Not Equals(r.Row(c), c.DefaultValue)) Then Return False
+            r.Delete()
+            Return True
+        End Function
+
+        ' Mono's DataView reports an added row again when the row is saved, and the grid then shows
+        ' it twice; once the current event is over, rows beyond the list are taken away.
+        Protected Overrides Sub OnDataSourceChanged(e As EventArgs)
+            MyBase.OnDataSourceChanged(e)
+            Dim bs = TryCast(DataSource, BindingSource)
+            If bs IsNot Nothing Then AddHandler bs.ListChanged, Sub(s, a)
+                                                                    If a.ListChangedType = ComponentModel.ListChangedType.ItemAdded AndAlso IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf DropExtraRows))
+                                                                End Sub
+        End Sub
+
+        Private Sub DropExtraRows()
+            Dim cm = TryCast(BindingContext(DataSource, DataMember), CurrencyManager), shown = If(NewRowIndex >= 0, 1, 0)
+            Do While cm IsNot Nothing AndAlso MyBase.RowCount - shown > cm.Count
+                GetType(DataGridViewRowCollection).GetMethod("RemoveAtInternal", Hidden).Invoke(Rows, {MyBase.RowCount - shown - 1})
+            Loop
+        End Sub
+
+        ' Mono raises CellValidated before it stores the edited value, and stores it afterwards even
+        ' when a CellValidated handler has changed the cell. As in .NET, the value is stored first
+        ' here, and what the handlers leave in the cell is kept.
+        Private inCheck, checkedCell As DataGridViewCell, kept As Object
+
+        Protected Overrides Sub OnCellValidating(e As DataGridViewCellValidatingEventArgs)
+            MyBase.OnCellValidating(e)
+            If Not e.Cancel AndAlso IsCurrentCellInEditMode Then CurrentCell.Value = e.FormattedValue : inCheck = CurrentCell
+        End Sub
+
+        Protected Overrides Sub OnCellValidated(e As DataGridViewCellEventArgs)
+            MyBase.OnCellValidated(e)
+            If inCheck IsNot Nothing AndAlso inCheck.RowIndex >= 0 Then checkedCell = inCheck : kept = inCheck.Value
+            inCheck = Nothing
+        End Sub
+
+        Protected Overrides Sub OnCellValueChanged(e As DataGridViewCellEventArgs)
+            Dim c = checkedCell
+            If c IsNot Nothing AndAlso c.RowIndex = e.RowIndex AndAlso c.ColumnIndex = e.ColumnIndex Then
+                checkedCell = Nothing
+                If Not Equals(c.Value, kept) Then c.Value = kept : Return
+            End If
+            MyBase.OnCellValueChanged(e)
+        End Sub
+
+        Protected Overrides Sub OnCellEndEdit(e As DataGridViewCellEventArgs)
+            checkedCell = Nothing
+            If added IsNot Nothing AndAlso Rows(e.RowIndex).DataBoundItem Is added Then added = Nothing
+            MyBase.OnCellEndEdit(e)
+        End Sub
+
         ' Steps cell by cell, so CellEnter handlers that change ReadOnly are seen before a cell is passed over.
         Private Function MoveToNextCol() As Boolean
             If CurrentCell Is Nothing Then Return False

@@ -217,3 +217,14 @@ UPDATE Users SET
     o1 = 1, o2 = 1, o3 = 1, o4 = 1, o5 = 1, o6 = 1, o7 = 1, o8 = 1, o9 = 1
 WHERE UserCode = 'admin'
 GO
+
+-- Samples, so that a new install can make a recipe: the pickers only pick, no screen adds these.
+INSERT INTO Customer (CusCode, CusName, CreateUser) VALUES ('C001', N'示例客户一', 'admin')
+INSERT INTO Customer (CusCode, CusName, CreateUser) VALUES ('C002', N'示例客户二', 'admin')
+INSERT INTO Material (MatCode, MatName, CreateUser) VALUES ('M001', N'全棉纱', 'admin')
+INSERT INTO Material (MatCode, MatName, CreateUser) VALUES ('M002', N'涤纶纱', 'admin')
+INSERT INTO ProdColor (ProdColor) VALUES (N'红色')
+INSERT INTO ProdColor (ProdColor) VALUES (N'蓝色')
+INSERT INTO Product (ProdCode, ProdName, Units, CreateUser) VALUES ('P001', N'全棉色纱', 'kg', 'admin')
+INSERT INTO Product (ProdCode, ProdName, Units, CreateUser) VALUES ('P002', N'涤纶色纱', 'kg', 'admin')
+GO
