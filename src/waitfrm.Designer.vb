@@ -19,7 +19,6 @@ Partial Class waitfrm
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.ProgressBar1 = New System.Windows.Forms.ProgressBar()
         Me.lab_cancel = New System.Windows.Forms.Label()
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.SuspendLayout()
@@ -28,15 +27,8 @@ Partial Class waitfrm
         '
         Me.Label1.Location = New System.Drawing.Point(12, 12)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(276, 20)
+        Me.Label1.Size = New System.Drawing.Size(276, 40)
         Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        '
-        'ProgressBar1
-        '
-        Me.ProgressBar1.Location = New System.Drawing.Point(12, 38)
-        Me.ProgressBar1.Name = "ProgressBar1"
-        Me.ProgressBar1.Size = New System.Drawing.Size(276, 16)
-        Me.ProgressBar1.Style = System.Windows.Forms.ProgressBarStyle.Marquee
         '
         'lab_cancel
         '
@@ -61,7 +53,6 @@ Partial Class waitfrm
         Me.ClientSize = New System.Drawing.Size(300, 80)
         Me.ControlBox = False
         Me.Controls.Add(Me.lab_cancel)
-        Me.Controls.Add(Me.ProgressBar1)
         Me.Controls.Add(Me.Label1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.Name = "waitfrm"
@@ -75,7 +66,6 @@ Partial Class waitfrm
     End Sub
 
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
     Friend WithEvents lab_cancel As System.Windows.Forms.Label
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
 End Class
