@@ -106,6 +106,7 @@ Public Class Process_Add
             .Current("Remarks") = mybs.Current("RecRemarks")
         End With
         ProcessBindingSource.EndEdit()
+        ProcessBindingSource.ResetBindings(False) ' Mono shows a committed row's changes only on a reset
         mytb.Dispose()
         '复制配方明细到工艺单明细
         DyeDb.ProcStep12.Clear()
@@ -117,6 +118,7 @@ Public Class Process_Add
         mytb2.Fill(DyeDb.RecDetail, Recid)
         For Each ix As DataRow In DyeDb.RecDetail.Rows
             ProcStep12BindingSource.AddNew()
+            ProcStep12BindingSource.MoveLast() ' Mono's AddNew leaves Current on the first row
             With ProcStep12BindingSource
                 .Current("DyeID") = ix("DyeID")
                 .Current("DyeCode") = ix("DyeCode")
@@ -163,7 +165,7 @@ Public Class Process_Add
                         .Current("Remarks") = myreader("Remarks")
                         .Current("WaterRatio") = myreader("WaterRatio")
                         .Current("WaterQty") = myreader("WaterQty")
-
+                        .ResetBindings(False)
                     End With
                 Else
                     MsgBox("无数据")
@@ -251,6 +253,9 @@ Public Class Process_Add
         Else
             ' Pushes the bound text boxes into the rows so weight and product are read from the
             ' row.
+            For Each b As Binding In BindingContext(ProcessBindingSource).Bindings ' Mono's EndEdit does not; an empty number stays as it was
+                Try : b.WriteValue() : Catch : End Try
+            Next
             ProcessBindingSource.EndEdit()
             ProcStep12BindingSource.EndEdit()
             With ProcessBindingSource
@@ -286,6 +291,7 @@ Public Class Process_Add
             If Me.ProcID = 0 Then
                 mycmd.CommandText = "exec getFormNo 'PROCFRM'"
                 Me.ProcessBindingSource.Current("FormNo") = mycmd.ExecuteScalar
+                txt_FormNo.DataBindings(0).ReadValue() ' Mono does not show it and would write the box's old text back
             End If
             Me.ProcessBindingSource.EndEdit()
             ProcessTableAdapter.Update(Me.DyeDb.Process)
@@ -334,6 +340,7 @@ Public Class Process_Add
             ProcessBindingSource.Current("ProdName") = F.ProductBindingSource.Current("ProdName")
             ProcessBindingSource.Current("ProdID") = F.ProductBindingSource.Current("ProdID")
             ProcessBindingSource.EndEdit()
+            txt_ProdName.DataBindings(0).ReadValue() ' Mono does not show a committed row's change
         End If
         txt_ProdName.Focus()
     End Sub
@@ -427,6 +434,7 @@ Public Class Process_Add
                 .Current("cusID") = f.CustomerBindingSource.Current("cusID")
                 .EndEdit()
             End With
+            txt_cuscode.DataBindings(0).ReadValue() : txt_cusname.DataBindings(0).ReadValue()
         End If
     End Sub
 End Class
