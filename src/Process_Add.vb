@@ -253,7 +253,9 @@ Public Class Process_Add
         Else
             ' Pushes the bound text boxes into the rows so weight and product are read from the
             ' row.
-            For Each b As Binding In BindingContext(ProcessBindingSource).Bindings ' Mono's EndEdit does not; an empty number stays as it was
+            ' Mono's EndEdit writes no box back, so each binding does it here (text that is not a
+            ' number is left out).
+            For Each b As Binding In BindingContext(ProcessBindingSource).Bindings
                 Try : b.WriteValue() : Catch : End Try
             Next
             ProcessBindingSource.EndEdit()

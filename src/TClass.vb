@@ -76,6 +76,13 @@ Namespace TClass
 
         Public Sub New()
             Controls.Add(cover)
+            AddHandler DataBindings.CollectionChanged, Sub(s, e) If e.Action = ComponentModel.CollectionChangeAction.Add Then AddHandler CType(e.Element, Binding).Parse, AddressOf EmptyIsNull
+        End Sub
+
+        ' Mono's binding cannot turn an empty box into a number or a date, and then keeps the focus
+        ' in the box, even one never typed in (.NET takes only typed text): empty is stored as null.
+        Private Sub EmptyIsNull(sender As Object, e As ConvertEventArgs)
+            If e.DesiredType IsNot GetType(String) AndAlso TypeOf e.Value Is String AndAlso e.Value = "" Then e.Value = DBNull.Value
         End Sub
 
         Protected Overrides Sub OnEnabledChanged(e As EventArgs)

@@ -47,12 +47,16 @@ Public Class ProcessTests
                            day.Date, no, category, weight, pieces, remarks, rec))
     End Function
 
-    ' Types text into a box and leaves it, as a user does (Validating and Validated run).
-    Private Shared Sub Typed(box As Control, text As String)
+    ' Types text into a box and leaves it, as a user does (Validating and Validated run); False
+    ' when validation keeps the focus in the box.
+    Private Shared Function Typed(box As Control, text As String) As Boolean
         box.Text = text
-        GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {New CancelEventArgs})
+        Dim e As New CancelEventArgs
+        GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {e})
+        If e.Cancel Then Return False
         GetType(Control).GetMethod("OnValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {EventArgs.Empty})
-    End Sub
+        Return True
+    End Function
 
     Private Shared Failed As Exception
 
@@ -122,6 +126,7 @@ Public Class ProcessTests
                                       End Sub)
                 p.Button1.PerformClick()
                 Assert.Equal("客户" & other, p.txt_cusname.Text)
+                Assert.True(Typed(p.txt_weight, ""))
                 Typed(p.txt_weight, "12.3")
                 Typed(p.txt_WaterRatio, "8")
                 Typed(p.txt_pieces, "3")
@@ -353,7 +358,7 @@ Public Class ProcessTests
             For Each btn In {frm.btn_add1, frm.btn_add2}
                 OnDialog = Sub(f)
                                shown.Add(f.GetType.Name)
-                               f.BeginInvoke(Sub() f.Close())
+                               f.BeginInvoke(Sub() f.DialogResult = DialogResult.Cancel)
                            End Sub
                 btn.PerformClick()
                 Pump()
