@@ -29,6 +29,7 @@ Partial Class waitfrm
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(276, 40)
         Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label1.Visible = False
         '
         'lab_cancel
         '

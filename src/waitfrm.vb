@@ -3,6 +3,7 @@
 ''' caller sets waitfrm_exit.
 ''' </summary>
 Public Class waitfrm
+    Private shown As Date = Now
 
     Public Property P_labeltext As String
         Get
@@ -14,6 +15,9 @@ Public Class waitfrm
     End Property
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        ' The message shows once the work has taken half a second: a quick query draws no text
+        ' from this thread while the caller's thread draws its own.
+        If Now > shown.AddMilliseconds(500) Then Label1.Visible = True
         If waitfrm_exit Then
             Timer1.Enabled = False
             Me.DialogResult = DialogResult.OK

@@ -16,6 +16,7 @@ bash stubs/printer/setup.sh >/dev/null
 # TIEDYE_PORT runs the stand-in on another port, which the tests then name (several on a machine).
 port=${TIEDYE_PORT:-14330}
 [ -n "${TIEDYE_PORT:-}" ] && export TIEDYE_SQL="127.0.0.1,$port"
+(echo >/dev/tcp/127.0.0.1/$port) 2>/dev/null && { echo "port $port is in use: stop the server there first"; exit 1; }
 db=$(mktemp -d)/TieDyeDb.db
 dotnet stubs/SqlServer/bin/SqlServer.dll --db "$db" --schema src/sql/TieDyeDb.sql --port "$port" >"$db.log" 2>&1 &
 sql=$!
