@@ -13,7 +13,11 @@ Public Class Corrective_add
             ProcessBindingSource.Current(dr.ColumnName) = f.ProcessBindingSource.Current(dr.ColumnName)
         Next
         ProcessBindingSource.Current("ProcFormNo") = f.ProcessBindingSource.Current("FormNo")
+        ' Gives the bound check box a value instead of DBNull (a process sheet leaves it empty).
+        ProcessBindingSource.Current("isNotProportion") = isnull(ProcessBindingSource.Current("isNotProportion"), False)
         ProcessBindingSource.EndEdit()
+        ' Shows the copied values: Mono's bound boxes do not follow changes to a row no longer in edit.
+        ProcessBindingSource.ResetBindings(False)
         ' Existing lines are cleared even when the detail box is unchecked, so the grid starts
         ' empty.
         DyeDb.ProcStep12.Clear()
@@ -33,18 +37,23 @@ Public Class Corrective_add
                     Do While dr.Read
                         ' Only step 1 and step 2 lines are copied.
                         If dr("step") = 1 Or dr("step") = 2 Then
-                            ProcStep12BindingSource.AddNew()
+                            ' The new row is filled and ended through the view AddNew returns: under Mono Current
+                            ' stays on the first line and EndEdit below does not reach a pending new line.
+                            Dim nr = ProcStep12BindingSource.AddNew()
                             For Each dc As DataColumn In DyeDb.ProcStep12.Columns
                                 ' StepName is not copied. Load and CheckData set it by RowNo.
                                 If dc.ColumnName.ToUpper = "STEPNAME" Then Continue For
-                                ProcStep12BindingSource.Current(dc.ColumnName) = dr(dc.ColumnName)
+                                nr(dc.ColumnName) = dr(dc.ColumnName)
                             Next
                             ' A null BasicQyt becomes 0, kept to the 6 places the grid shows.
-                            ProcStep12BindingSource.Current("BasicQyt") = round(isnull(ProcStep12BindingSource.Current("BasicQyt"), 0), 6)
+                            nr("BasicQyt") = round(isnull(nr("BasicQyt"), 0), 6)
+                            nr.EndEdit()
                         End If
 
                     Loop
                     ProcStep12BindingSource.EndEdit()
+                    ' Redraws the grid from the lines: Mono's grid keeps a blank row per line added this way.
+                    ProcStep12BindingSource.ResetBindings(False)
                 End Using
             End Using
         End If
@@ -199,7 +208,8 @@ Public Class Corrective_add
 
     Private Sub Grid1_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles Grid1.CellEnter
         ' The value on entry lets CellValidated detect a real change and revert a failed lookup.
-        OldValue = Grid1.CurrentCell.Value.ToString
+        ' Under Mono a line just added still has Nothing in its cells here.
+        OldValue = isnull(Grid1.CurrentCell.Value, "").ToString
     End Sub
 
     Private Sub Grid1_CellValidated(sender As Object, e As DataGridViewCellEventArgs) Handles Grid1.CellValidated
@@ -377,6 +387,8 @@ Public Class Corrective_add
             cnn.Dispose()
             cmd.Dispose()
         End Try
+        ' Shows the new number: Mono's boxes do not follow the row, and closing writes them back.
+        ProcessBindingSource.ResetBindings(False)
         ' Printing runs only after the commit, using the saved ID.
         If CheckBox1.Checked Then
             Dim f As New Prt_Proc
@@ -401,7 +413,8 @@ Public Class Corrective_add
         ProcessBindingSource.Current("ModifyUser") = LoginUserName
         ProcessBindingSource.Current("FormCategory") = 2
 
-        ProcessBindingSource.EndEdit()
+        ' No EndEdit before the colour check: it would commit a new sheet still without customer,
+        ' which the table refuses (CusCode may not be null), instead of showing the message.
 
         Dim i As Decimal = -1
 
@@ -410,6 +423,9 @@ Public Class Corrective_add
             txt_ColorNo.Focus()
             Return (-1)
         End If
+        ' .NET's EndEdit writes the bound boxes into the row, Mono's does not: the water quantity
+        ' that CalculateQty sets (never validated by the user) is written here.
+        txt_WaterQty.DataBindings("Text").WriteValue()
         ProcessBindingSource.EndEdit()
         ProcStep12BindingSource.EndEdit()
         With ProcessBindingSource

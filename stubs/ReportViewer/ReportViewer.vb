@@ -28,6 +28,8 @@ Public Class ReportViewer
     Public Property ZoomMode As ZoomMode = ZoomMode.Percent
     Public Property ZoomPercent As Integer = 100
     Private Boxes As List(Of Box), Message As String
+    ' Height left free at the top, where the real viewer has its toolbar (forms put buttons there).
+    Const Bar = 32
 
     Public Sub New()
         AutoScroll = True
@@ -56,7 +58,7 @@ Public Class ReportViewer
         Message = Nothing
         Try
             Boxes = LocalReport.Process()
-            AutoScrollMinSize = New Size(LocalReport.PageW * ZoomPercent * 0.96 + 20, LocalReport.PageCount * (LocalReport.PageH * ZoomPercent * 0.96 + 10) + 10)
+            AutoScrollMinSize = New Size(LocalReport.PageW * ZoomPercent * 0.96 + 20, LocalReport.PageCount * (LocalReport.PageH * ZoomPercent * 0.96 + 10) + 10 + Bar)
         Catch ex As Exception
             Boxes = Nothing
             While ex IsNot Nothing
@@ -71,12 +73,12 @@ Public Class ReportViewer
         MyBase.OnPaint(e)
         If Message IsNot Nothing Then
             e.Graphics.FillRectangle(Brushes.White, ClientRectangle)
-            e.Graphics.DrawString(Message, Font, Brushes.Black, New RectangleF(10, 10, Width - 20, Height - 20))
+            e.Graphics.DrawString(Message, Font, Brushes.Black, New RectangleF(10, 10 + Bar, Width - 20, Height - 20 - Bar))
         End If
         If Boxes Is Nothing Then Return
         Dim dpi = ZoomPercent * 0.96F
         For p = 0 To LocalReport.PageCount - 1
-            LocalReport.DrawPage(e.Graphics, Boxes, p, dpi, AutoScrollPosition.X + 10, AutoScrollPosition.Y + 10 + p * (LocalReport.PageH * dpi + 10))
+            LocalReport.DrawPage(e.Graphics, Boxes, p, dpi, AutoScrollPosition.X + 10, AutoScrollPosition.Y + 10 + Bar + p * (LocalReport.PageH * dpi + 10))
         Next
     End Sub
 End Class
