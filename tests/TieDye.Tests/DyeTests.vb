@@ -98,8 +98,9 @@ Public Class DyeTests
     <Fact>
     Public Sub DeleteIsRefusedWhileARecipeOrSheetUsesTheDye()
         Dim inRecipe = NewCode("DR"), inSheet = NewCode("DS"), unused = NewCode("DU")
-        Scalar("insert into RecipeDetail (RecID,DyeID,Step,RowNo) values (0,@p0,1,1)", AddDye(inRecipe))
-        Scalar("insert into ProcessDetail (ProcId,DyeID,Step,RowNo) values (0,@p0,1,1)", AddDye(inSheet))
+        ' The lines hang under id -1, which no screen loads (id 0 loads the lines of a new recipe or sheet).
+        Scalar("insert into RecipeDetail (RecID,DyeID,Step,RowNo) values (-1,@p0,1,1)", AddDye(inRecipe))
+        Scalar("insert into ProcessDetail (ProcId,DyeID,Step,RowNo) values (-1,@p0,1,1)", AddDye(inSheet))
         AddDye(unused)
         SignIn()
         Dim frm = DirectCast(Open("DyeStuff2"), TieDye.DyeStuff2)
