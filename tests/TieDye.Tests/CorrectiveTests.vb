@@ -104,11 +104,11 @@ Public Class CorrectiveTests
         Assert.Equal(color & " 客户" & color & " 800 " & no & " D1=4 D2=8", shown)
         Assert.Equal("rdlc\Report01.rdlc 3", preview)
         Dim id = Scalar("select ProcID from Process where ProcFormNo = @p0", no)
-        Dim h = Fetch("select FormNo, FormCategory, weight, WaterQty from Process where ProcID = @p0", id).Rows(0)
+        Dim h = Table("select FormNo, FormCategory, weight, WaterQty from Process where ProcID = @p0", id).Rows(0)
         Assert.Equal("JX 2 50 400", $"{Left(h(0), 2)} {h(1)} {h(2):0.##} {h(3):0.##}")
         Assert.Equal(frm.ProcessBindingSource.Current("ProcID"), id)
         Dim saved As New List(Of String)
-        For Each r As DataRow In Fetch("select DyeID, Step, RowNo, ActualQyt from ProcessDetail where ProcId = @p0 order by RowNo", id).Rows
+        For Each r As DataRow In Table("select DyeID, Step, RowNo, ActualQyt from ProcessDetail where ProcId = @p0 order by RowNo", id).Rows
             saved.Add(String.Join("/", r.ItemArray.Select(Function(v) CDec(v).ToString("0.###"))))
         Next
         Assert.Equal(3, saved.Count)
@@ -139,9 +139,9 @@ Public Class CorrectiveTests
         ' Process_Add refuses a sheet without product name when MustProdName is set; this one not.
         Assert.Equal({"没有输入色号", "没有输入重量0"}, Boxes)
         Assert.Equal(0, kept)
-        Dim h = Fetch("select ProcID, FormCategory, ProdID, weight from Process where ProcFormNo = @p0", no).Rows(0)
+        Dim h = Table("select ProcID, FormCategory, ProdID, weight from Process where ProcFormNo = @p0", no).Rows(0)
         Assert.Equal("2  60", $"{h(1)} {h(2)} {h(3):0.##}")
-        Assert.Equal("1/0.5 1/0.5", String.Join(" ", Fetch("select Step, PrtNo from ProcessDetail where ProcId = @p0", h(0)).Rows.Cast(Of DataRow).Select(Function(r) $"{r(0)}/{r(1):0.#}")))
+        Assert.Equal("1/0.5 1/0.5", String.Join(" ", Table("select Step, PrtNo from ProcessDetail where ProcId = @p0", h(0)).Rows.Cast(Of DataRow).Select(Function(r) $"{r(0)}/{r(1):0.#}")))
     End Sub
 
     <Fact>
@@ -233,19 +233,5 @@ Public Class CorrectiveTests
     End Sub
 
     ' Changes an option as read at sign-in (the table holds it read-only).
-    Private Sub SetOption(name As String, value As Object)
-        TieDye.SysOptionTB.Columns(name).ReadOnly = False
-        TieDye.SysOptionTB.Rows(0)(name) = value
-    End Sub
 
-    Private Function Fetch(sql As String, ParamArray args() As Object) As DataTable
-        Dim t As New DataTable
-        Using a As New SqlClient.SqlDataAdapter(sql, TieDye.getcnnstr)
-            For i = 0 To args.Length - 1
-                a.SelectCommand.Parameters.AddWithValue("@p" & i, args(i))
-            Next
-            a.Fill(t)
-        End Using
-        Return t
-    End Function
 End Class

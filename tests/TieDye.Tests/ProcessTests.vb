@@ -86,16 +86,6 @@ Public Class ProcessTests
         If ex IsNot Nothing Then Throw New Exception("in a dialog: " & ex.Message, ex)
     End Sub
 
-    Private Shared Function Table(sql As String, ParamArray args() As Object) As DataTable
-        Dim t As New DataTable
-        Using da As New SqlClient.SqlDataAdapter(sql, TieDye.getcnnstr)
-            For i = 0 To args.Length - 1
-                da.SelectCommand.Parameters.AddWithValue("@p" & i, args(i))
-            Next
-            da.Fill(t)
-        End Using
-        Return t
-    End Function
 
     ' The sheet's weight, pieces, water and category, and its lines' actual quantities.
     Private Shared Function Saved(procid As Integer) As String

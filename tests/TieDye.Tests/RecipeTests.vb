@@ -70,12 +70,6 @@ Public Class RecipeTests
         Return rid
     End Function
 
-    ''' <summary>Sets an option of the signed-in session (SysOptionTB) and returns the old value.</summary>
-    Private Shared Function SetOption(name As String, value As Object) As Object
-        TieDye.SysOptionTB.Columns(name).ReadOnly = False
-        SetOption = TieDye.SysOptionTB.Rows(0)(name)
-        TieDye.SysOptionTB.Rows(0)(name) = value
-    End Function
 
     Private Shared Function Unique() As String
         Return Guid.NewGuid.ToString("N").Substring(0, 8).ToUpper

@@ -88,6 +88,25 @@ Public Module Ui
         End Using
     End Function
 
+    ''' <summary>Runs one query on the database the program uses and returns its rows.</summary>
+    Public Function Table(sql As String, ParamArray args() As Object) As DataTable
+        Dim t As New DataTable
+        Using da As New SqlClient.SqlDataAdapter(sql, TieDye.getcnnstr)
+            For i = 0 To args.Length - 1
+                da.SelectCommand.Parameters.AddWithValue("@p" & i, args(i))
+            Next
+            da.Fill(t)
+        End Using
+        Return t
+    End Function
+
+    ''' <summary>Sets an option of the signed-in session (SysOptionTB) and returns the old value.</summary>
+    Public Function SetOption(name As String, value As Object) As Object
+        TieDye.SysOptionTB.Columns(name).ReadOnly = False
+        SetOption = TieDye.SysOptionTB.Rows(0)(name)
+        TieDye.SysOptionTB.Rows(0)(name) = value
+    End Function
+
     ''' <summary>Closes every form the test left open.</summary>
     Public Sub CloseAll()
         For Each f As Form In Application.OpenForms.Cast(Of Form).Reverse.ToList
