@@ -33,7 +33,6 @@ Partial Class waitfrm
         '
         'lab_cancel
         '
-        Me.lab_cancel.AutoSize = True
         Me.lab_cancel.Cursor = System.Windows.Forms.Cursors.Hand
         Me.lab_cancel.ForeColor = System.Drawing.Color.Blue
         Me.lab_cancel.Location = New System.Drawing.Point(252, 60)
@@ -49,8 +48,7 @@ Partial Class waitfrm
         '
         'waitfrm
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(300, 80)
         Me.ControlBox = False
         Me.Controls.Add(Me.lab_cancel)

@@ -113,5 +113,9 @@ Public Module Ui
             f.Close()
         Next
         Pump(100)
+        ' Finalizers run now, while this thread waits: Mono's drawing library is not safe when a
+        ' finalizer frees fonts and windows on its own thread while this one draws.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
     End Sub
 End Module
