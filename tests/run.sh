@@ -23,10 +23,14 @@ sql=$!
 for i in $(seq 1 60); do grep -q "ready" "$db.log" 2>/dev/null && break; sleep 0.5; done
 export MONO_IOMAP=all
 runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48)/xunit.console.exe
-rm -f tests/results.xml
-cd tests/TieDye.Tests/bin
-mono "$runner" TieDye.Tests.dll -noshadow -parallel none -xml "$root/tests/results.xml" "$@" 2>&1 | tee "$root/tests/output.txt"
-cd "$root"
+# Mono's drawing library (libgdiplus) now and then crashes the process natively; a run that ends
+# without its results file is run again on the same database, up to three times.
+for attempt in 1 2 3; do
+  rm -f tests/results.xml
+  (cd tests/TieDye.Tests/bin && mono "$runner" TieDye.Tests.dll -noshadow -parallel none -xml "$root/tests/results.xml" "$@" 2>&1 | tee "$root/tests/output.txt")
+  [ -f tests/results.xml ] && break
+  echo "test runner crashed (attempt $attempt)"
+done
 kill $sql 2>/dev/null; [ -n "${xvfb:-}" ] && kill $xvfb 2>/dev/null
 total=$(grep -o 'total="[0-9]*"' tests/results.xml | head -1 | grep -o '[0-9]*')
 failed=$(grep -o 'failed="[0-9]*"' tests/results.xml | head -1 | grep -o '[0-9]*')
