@@ -27,7 +27,7 @@ runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48)/xunit.c
 # without its results file (or hangs in its crash report) is run again on the same database, up to three times.
 for attempt in 1 2 3; do
   rm -f tests/results.xml
-  (cd tests/TieDye.Tests/bin && MONO_DEBUG=no-gdb-backtrace timeout 900 mono "$runner" TieDye.Tests.dll -noshadow -parallel none -xml "$root/tests/results.xml" "$@" 2>&1 | tee "$root/tests/output.txt")
+  (cd tests/TieDye.Tests/bin && MONO_DEBUG=no-gdb-backtrace timeout 300 mono "$runner" TieDye.Tests.dll -noshadow -parallel none -xml "$root/tests/results.xml" "$@" 2>&1 | tee "$root/tests/output.txt")
   [ -f tests/results.xml ] && break
   echo "test runner crashed (attempt $attempt)"
 done
