@@ -26,31 +26,9 @@ Public Class CorrectiveTests
         Return "C" & (Now.Ticks \ 1000 Mod 10000000).ToString("0000000")
     End Function
 
-    ' A handler for a dialog of type F only (Ui offers the outer dialog first, so another is handed
-    ' back); it runs after the timer tick, so the dialogs it opens are answered too. An error is
-    ' put in Boxes and ends the dialog (Dispose: a box that fails validation keeps Close from it).
-    Private Function Dlg(Of F As Form)(act As Action(Of F)) As Action(Of Form)
-        Dim h As Action(Of Form) = Nothing
-        h = Sub(x)
-                If TypeOf x Is F Then
-                    x.BeginInvoke(Sub()
-                                      Try
-                                          act(x)
-                                      Catch ex As Exception
-                                          Boxes.Add(ex.ToString)
-                                          x.Dispose()
-                                      End Try
-                                  End Sub)
-                Else
-                    OnDialog = h
-                End If
-            End Sub
-        Return h
-    End Function
-
     ' Copies the sheet of colour color into correction sheet c through the search dialog.
     Private Sub CopySheet(c As TieDye.Corrective_add, color As String)
-        OnDialog = Dlg(Of TieDye.Corrective_add_search)(Sub(q)
+        OnForm(Of TieDye.Corrective_add_search)(Sub(q)
                                                              q.Text1.Text = color
                                                              q.btn_search.PerformClick()
                                                              q.CheckBox1.Checked = True
@@ -77,20 +55,20 @@ Public Class CorrectiveTests
         SignIn()
         Dim frm As TieDye.ProcessFrm = Open("ProcessFrm")
         Dim shown = "", preview = ""
-        OnDialog = Dlg(Of TieDye.Corrective_add)(
+        OnForm(Of TieDye.Corrective_add)(
             Sub(c)
                 CopySheet(c, color)
                 shown = c.txt_ColorNo.Text & " " & c.txt_cusname.Text & " " & c.txt_WaterQty.Text & " " & c.Text1.Text & " " & Lines(c)
                 ' A new line whose code is picked in DyeStuff2 (double-click on its code cell).
                 c.Button2.PerformClick()
-                OnDialog = Dlg(Of TieDye.DyeStuff2)(Sub(d)
+                OnForm(Of TieDye.DyeStuff2)(Sub(d)
                                                         d.Text1.Text = color & "P"
                                                         d.Btn_select.PerformClick()
                                                     End Sub)
                 GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c.Grid1, {New DataGridViewCellEventArgs(0, c.Grid1.CurrentCell.RowIndex)})
                 c.ProcStep12BindingSource.Current("BasicQyt") = 2
                 Type(c.txt_weight, "50")
-                OnDialog = Dlg(Of TieDye.Prt_Proc)(Sub(p)
+                OnForm(Of TieDye.Prt_Proc)(Sub(p)
                                                        Dim t As DataTable = p.ReportViewer1.LocalReport.DataSources.Last(Function(s) s.Name = "ProcDetail").Value
                                                        preview = p.ReportViewer1.LocalReport.ReportPath & " " & t.Rows.Count
                                                        p.Close()
@@ -124,7 +102,7 @@ Public Class CorrectiveTests
         SetOption("MustProdName", True)
         Dim frm As TieDye.ProcessFrm = Open("ProcessFrm")
         Dim kept = -1
-        OnDialog = Dlg(Of TieDye.Corrective_add)(
+        OnForm(Of TieDye.Corrective_add)(
             Sub(c)
                 c.btn_Save.PerformClick()
                 CopySheet(c, color)
@@ -151,7 +129,7 @@ Public Class CorrectiveTests
         SignIn()
         Dim frm As TieDye.ProcessFrm = Open("ProcessFrm")
         Dim seen As New List(Of String)
-        OnDialog = Dlg(Of TieDye.Corrective_add)(
+        OnForm(Of TieDye.Corrective_add)(
             Sub(c)
                 CopySheet(c, color)
                 ' Water = weight x ratio; a line = BasicQyt x water / 100, to 3 places.
@@ -187,7 +165,7 @@ Public Class CorrectiveTests
         Dim before = If(IO.Directory.Exists(pdf), IO.Directory.GetFiles(pdf), {})
         SignIn()
         Dim filled = ""
-        OnDialog = Dlg(Of TieDye.Prt_Proc)(Sub(p)
+        OnForm(Of TieDye.Prt_Proc)(Sub(p)
                                                Dim r = p.ReportViewer1.LocalReport
                                                ' The last source of a name counts (the designer adds binding sources first).
                                                Dim src = Function(n As String) r.DataSources.Last(Function(d) d.Name = n).Value
@@ -211,7 +189,7 @@ Public Class CorrectiveTests
         SignIn()
         SetOption("ReportName", "")
         Dim path As String = "-"
-        OnDialog = Dlg(Of TieDye.Prt_Proc)(Sub(p)
+        OnForm(Of TieDye.Prt_Proc)(Sub(p)
                                                path = p.ReportViewer1.LocalReport.ReportPath
                                                p.Close()
                                            End Sub)

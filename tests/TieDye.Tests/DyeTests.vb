@@ -21,7 +21,7 @@ Public Class DyeTests
     ''' <summary>Fills the modal DyeStuff2_Add once it shows, outside the watch timer's tick so that
     ''' the message boxes its buttons raise get answered.</summary>
     Private Shared Sub OnAddForm(fill As Action(Of TieDye.DyeStuff2_Add))
-        OnDialog = Sub(f) f.BeginInvoke(Sub() fill(DirectCast(f, TieDye.DyeStuff2_Add)))
+        OnForm(fill)
     End Sub
 
     <Fact>

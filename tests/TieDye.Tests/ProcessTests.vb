@@ -58,33 +58,6 @@ Public Class ProcessTests
         Return True
     End Function
 
-    Private Shared Failed As Exception
-
-    ' Runs act on the next modal form of type T once it shows, outside the timer that found it, so
-    ' that message boxes and dialogs it opens are answered too. A failure closes the form and is
-    ' thrown again by Rethrow.
-    Private Shared Sub OnForm(Of T As Form)(act As Action(Of T))
-        OnDialog = Sub(f)
-                       If TypeOf f Is T Then
-                           f.BeginInvoke(Sub()
-                                             Try
-                                                 act(CType(f, T))
-                                             Catch ex As Exception
-                                                 If Failed Is Nothing Then Failed = ex
-                                                 f.DialogResult = DialogResult.Abort
-                                             End Try
-                                         End Sub)
-                       Else
-                           OnForm(act)
-                       End If
-                   End Sub
-    End Sub
-
-    Private Shared Sub Rethrow()
-        Dim ex = Failed
-        Failed = Nothing
-        If ex IsNot Nothing Then Throw New Exception("in a dialog: " & ex.Message, ex)
-    End Sub
 
 
     ' The sheet's weight, pieces, water and category, and its lines' actual quantities.

@@ -8,34 +8,20 @@ Public Class RecipeTests
         CloseAll()
     End Sub
 
-    Private Shared Failure As Exception
-
     ''' <summary>
     ''' Hands the next modal form of type T to act, posted so that it runs in the dialog's own loop.
     ''' The dialog is closed after act if still open; an exception in act is thrown again by Done.
     ''' </summary>
     Private Shared Sub OnNext(Of T As Form)(act As Action(Of T))
-        OnDialog = Sub(f)
-                       If TypeOf f IsNot T Then
-                           OnNext(act)
-                       Else
-                           f.BeginInvoke(New MethodInvoker(Sub()
-                                                               Try
-                                                                   act(f)
-                                                               Catch ex As Exception
-                                                                   Failure = ex
-                                                               End Try
-                                                               If f.Visible Then f.Close()
-                                                           End Sub))
-                       End If
-                   End Sub
+        OnForm(Of T)(Sub(f)
+                         act(f)
+                         If f.Visible Then f.Close()
+                     End Sub)
     End Sub
 
     Private Shared Sub Done()
         Pump()
-        Dim ex = Failure
-        Failure = Nothing
-        If ex IsNot Nothing Then Throw New Exception("in a dialog", ex)
+        Rethrow()
     End Sub
 
     ''' <summary>In the next picker of type T, types text into its quick filter and takes the first row.</summary>
@@ -69,7 +55,6 @@ Public Class RecipeTests
         Next
         Return rid
     End Function
-
 
     Private Shared Function Unique() As String
         Return Guid.NewGuid.ToString("N").Substring(0, 8).ToUpper

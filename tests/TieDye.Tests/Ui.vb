@@ -13,6 +13,8 @@ Public Module Ui
     Public Answer As DialogResult = DialogResult.Yes
     ''' <summary>Called with each modal form (not a message box) shown by the code under test.</summary>
     Public OnDialog As Action(Of Form)
+    ''' <summary>The first failure inside a dialog handler; CloseAll throws it again.</summary>
+    Public DialogFailure As Exception
     Private WithEvents Watch As Timer
 
     Sub New()
@@ -43,7 +45,36 @@ Public Module Ui
         Boxes.Clear()
         Answer = DialogResult.Yes
         OnDialog = Nothing
+        DialogFailure = Nothing
         Watch.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Runs act on the next modal form of type T once it shows, outside the timer that found it, so
+    ''' that message boxes and dialogs it opens are answered too. A failure ends the form and is kept.
+    ''' </summary>
+    Public Sub OnForm(Of T As Form)(act As Action(Of T))
+        OnDialog = Sub(f)
+                       If TypeOf f IsNot T Then
+                           OnForm(act)
+                           Return
+                       End If
+                       f.BeginInvoke(New MethodInvoker(Sub()
+                                                           Try
+                                                               act(CType(f, T))
+                                                           Catch ex As Exception
+                                                               If DialogFailure Is Nothing Then DialogFailure = ex
+                                                               f.Dispose()
+                                                           End Try
+                                                       End Sub))
+                   End Sub
+    End Sub
+
+    ''' <summary>Throws again a failure inside a dialog handler.</summary>
+    Public Sub Rethrow()
+        Dim ex = DialogFailure
+        DialogFailure = Nothing
+        If ex IsNot Nothing Then Throw New Exception("in a dialog: " & ex.Message, ex)
     End Sub
 
     ''' <summary>Runs the message loop for a while so that loads, timers and paints happen.</summary>
@@ -117,5 +148,6 @@ Public Module Ui
         ' finalizer frees fonts and windows on its own thread while this one draws.
         GC.Collect()
         GC.WaitForPendingFinalizers()
+        Rethrow()
     End Sub
 End Module
