@@ -160,7 +160,7 @@ Public Class DyeStuff2
         setfrm.ShowDialog()
         If setfrm.DialogResult = System.Windows.Forms.DialogResult.OK Then
             Me.DyestuffTableAdapter.FillAll(Me.DyeDb.Dyestuff)
-            addlog(Me.Text, "新增", "")
+            addlog(Me.Text, "修改", "")
         End If
         setfrm.Dispose()
         Me.Grid1.Focus()

@@ -52,8 +52,10 @@ Public Class DyeTests
                       a.ComboBox1.SelectedItem = "Kg"
                       a.Button1.PerformClick()
                   End Sub)
+        Dim lastLog = CInt(Scalar("select max(id) from dyelog"))
         frm.btn_edit.PerformClick()
         Pump()
+        Assert.Equal("修改", Scalar("select CmdName from dyelog where id>@p0", lastLog))
         Assert.Equal(code & "TrueFalse", shown)
         Assert.Equal("soap 2", frm.DyestuffBindingSource.Current("DyeName"))
         Assert.Equal("Kg", Scalar("select DyeUnits from Dyestuff where DyeCode=@p0", code))
