@@ -350,6 +350,10 @@ Public Class Process_Add
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
         ' The preview uses the unsaved in-memory data: step 1 lines, then step 2 lines. Lines of
         ' any other step are left out.
+        ' As on saving, each binding writes its box into the row (Mono's boxes do not).
+        For Each b As Binding In BindingContext(ProcessBindingSource).Bindings
+            Try : b.WriteValue() : Catch : End Try
+        Next
         Dim mytb As DataTable = DyeDb.ProcStep12.Clone
         mytb.Clear()
         Dim selectedrows As DataRow() = DyeDb.ProcStep12.Select("step=1")

@@ -77,7 +77,7 @@ Public Class ProcessTests
         SignIn()
         Dim frm As TieDye.ProcessFrm = Open("ProcessFrm")
         Dim lastNo = CInt(Scalar("select LastNo from FormNoCounter where FormName = 'PROCFRM'"))
-        Dim preview As TieDye.Prt_Proc = Nothing, printed As TieDye.Prt_Proc = Nothing
+        Dim preview As TieDye.Prt_Proc = Nothing, printed As TieDye.Prt_Proc = Nothing, shown = ""
         OnForm(Of TieDye.Process_Add)(
             Sub(p)
                 Typed(p.txt_ColorNo, other)
@@ -93,6 +93,7 @@ Public Class ProcessTests
                 Typed(p.txt_weight, "12.3")
                 Typed(p.txt_WaterRatio, "8")
                 Typed(p.txt_pieces, "3")
+                Typed(p.txt_MachineNo, "M9")
                 OnForm(Of TieDye.Product)(Sub(f)
                                               f.Text1.Text = color
                                               f.Btn_select.PerformClick()
@@ -102,6 +103,8 @@ Public Class ProcessTests
                 Assert.Equal("98", p.txt_WaterQty.Text)
                 OnForm(Of TieDye.Prt_Proc)(Sub(f)
                                                preview = f
+                                               Dim t As DataTable = f.ReportViewer1.LocalReport.DataSources.Last(Function(d) d.Name = "ProcTitle").Value
+                                               shown = $"{t.Rows(0)("Pieces")} {t.Rows(0)("MachineNo")} {t.Rows(0)("WaterQty")}"
                                                f.Close()
                                            End Sub)
                 p.Button6.PerformClick()
@@ -121,6 +124,7 @@ Public Class ProcessTests
         Assert.Equal("12.3/3/98/1 2.45;9.8", Saved(procid))
         Assert.Equal(prod & "客户" & other, Scalar("select cast(a.ProdID as varchar) + c.CusName from Process a join Customer c on a.CusID = c.CusID where a.ProcID = @p0", procid))
         Assert.Equal(0, preview.procid)
+        Assert.Equal("3 M9 98", shown)
         Assert.Equal(2, preview.ProcDetail.Rows.Count)
         Assert.Equal(procid, printed.procid)
         Assert.Equal(formNo, frm.ProcessBindingSource.Current("FormNo"))
