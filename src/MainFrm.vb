@@ -9,6 +9,9 @@ Public Class MainFrm
     Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
         ' The tab names the screen's form: selecting it brings that screen to the front.
         If TabControl1.SelectedTab Is Nothing Then Exit Sub
+        ' The strip has no room for a page. Under Mono the first page, laid out while the strip had
+        ' no tab row yet, keeps that window when it shrinks to nothing and covers the tabs once shown again.
+        TabControl1.SelectedTab.Hide()
         Dim frm As Form = Application.OpenForms(TabControl1.SelectedTab.Name)
         If frm IsNot Nothing AndAlso Not frm.ContainsFocus Then frm.Activate()
     End Sub
