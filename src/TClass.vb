@@ -165,7 +165,10 @@ Namespace TClass
             Return MyBase.ProcessDialogKey(keyData)
         End Function
 
+        ' Mono's OnKeyDown hands the key here after the KeyDown handlers even when one of them has set
+        ' e.Handled (a picker's Enter then took the row below); as in .NET, a handled key is left alone.
         Protected Overrides Function ProcessDataGridViewKey(e As KeyEventArgs) As Boolean
+            If e.Handled Then Return True
             If PassEnterToNextCol AndAlso e.KeyData = Keys.Enter AndAlso MoveToNextCol() Then Return True
             Return MyBase.ProcessDataGridViewKey(e)
         End Function

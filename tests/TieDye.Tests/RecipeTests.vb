@@ -173,6 +173,34 @@ Public Class RecipeTests
         Assert.Equal(1L, CLng(Scalar("select count(*) from Recipe where ColorNo = @p0", "N" & u)))
     End Sub
 
+    ''' <summary>Enter in the customer picker takes the highlighted customer, not the one below it.</summary>
+    <Fact>
+    Public Sub EnterInThePickerTakesTheHighlightedRow()
+        SignIn()
+        Dim u = Unique()
+        For i = 1 To 2
+            NewId("insert into Customer (CusCode, CusName) values (@p0, @p1)", "C" & u & i, "客户" & u & i)
+        Next
+        Dim ed As New TieDye.Recipe_Add(0)
+        ed.Show()
+        Pump()
+        Dim want = ""
+        OnForm(Of TieDye.Cus)(
+            Sub(f)
+                f.Text1.Text = "C" & u
+                f.Grid1.Focus()
+                f.Grid1.CurrentCell = f.Grid1(0, 0)
+                want = CStr(f.Grid1("col_Name", 0).Value)
+                ' Enter as a key press, left to the picker's own message loop.
+                Dim xplat = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUI")
+                xplat.GetMethods(BindingFlags.Static Or BindingFlags.NonPublic).First(Function(m) m.Name = "PostMessage" AndAlso m.GetParameters.Length = 4).Invoke(Nothing,
+                    {f.Grid1.Handle, [Enum].ToObject(xplat.Assembly.GetType("System.Windows.Forms.Msg"), &H100), New IntPtr(Keys.Enter), IntPtr.Zero})
+            End Sub)
+        ed.Button4.PerformClick()
+        Done()
+        Assert.Equal(want, ed.txt_cusname.Text)
+    End Sub
+
     ''' <summary>Job 9: the preview fills the report's data sources from the recipe, and printing makes a PDF.</summary>
     <Fact>
     Public Sub PrintPreviewFillsTheReportFromTheRecipeAndPrints()
