@@ -111,10 +111,10 @@ Partial Class MainFrm
         '
         Me.Icon6.Name = "Icon6"
         Me.Icon6.P_enabled = "1"
-        Me.Icon6.P_frm = "pricesFrm_add"
+        Me.Icon6.P_frm = "pricesFrm"
         Me.Icon6.P_image1 = "report06"
         Me.Icon6.P_image2 = "report06"
-        Me.Icon6.P_text = "新单价"
+        Me.Icon6.P_text = "单价表"
         Me.Icon6.Size = New System.Drawing.Size(91, 93)
         Me.Icon6.TabIndex = 6
         '

@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>Dyes and auxiliaries (DyeStuff2, DyeStuff2_Add), the price list (pricesFrm_add) and the operation log.</summary>
+''' <summary>Dyes and auxiliaries (DyeStuff2, DyeStuff2_Add), the price lists (pricesFrm, pricesFrm_add) and the operation log.</summary>
 Public Class DyeTests
     Implements IDisposable
 
@@ -122,30 +122,78 @@ Public Class DyeTests
         Dim c1 = NewCode("DP"), c2 = NewCode("DP")
         Dim id1 = AddDye(c1), id2 = AddDye(c2)
         SignIn()
-        Dim frm = DirectCast(Open("pricesFrm_add"), TieDye.pricesFrm_add)
-        ' A dye is picked by double-clicking it in the filtered list; picked twice it stays one line.
-        For Each code In {c1, c2, c1}
-            frm.TextBox1.Text = code
-            GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm.Grid1, {New DataGridViewCellEventArgs(0, 0)})
-        Next
-        Assert.Equal({c1, c2}, frm.Grid2.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(1).Value)))
-        frm.Button1.PerformClick()
+        Dim list = DirectCast(Open("pricesFrm"), TieDye.pricesFrm)
+        Dim picked As String() = Nothing, refused As String() = Nothing
+        OnForm(Of TieDye.pricesFrm_add)(
+            Sub(frm)
+                ' A dye is picked by double-clicking it in the filtered list; picked twice it stays one line.
+                For Each code In {c1, c2, c1}
+                    frm.TextBox1.Text = code
+                    GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm.Grid1, {New DataGridViewCellEventArgs(0, 0)})
+                Next
+                picked = frm.Grid2.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(1).Value)).ToArray
+                frm.Button1.PerformClick()
+                refused = Boxes.ToArray
+                For i = 0 To 1
+                    frm.Grid2.CurrentCell = frm.Grid2.Rows(i).Cells("col_Prices")
+                    frm.Grid2.BeginEdit(True)
+                    frm.Grid2.EditingControl.Text = {"12.5", "3"}(i)
+                    frm.Grid2.EndEdit()
+                Next
+                frm.Button1.PerformClick()
+            End Sub)
+        list.btn_add.PerformClick()
         Pump()
-        Assert.Equal({"第 1 行没有输入单价，请检查"}, Boxes)
-        For i = 0 To 1
-            frm.Grid2.CurrentCell = frm.Grid2.Rows(i).Cells("col_Prices")
-            frm.Grid2.BeginEdit(True)
-            frm.Grid2.EditingControl.Text = {"12.5", "3"}(i)
-            frm.Grid2.EndEdit()
-        Next
-        frm.Button1.PerformClick()
-        Pump()
+        Rethrow()
+        Assert.Equal({c1, c2}, picked)
+        Assert.Equal({"第 1 行没有输入单价，请检查"}, refused)
         Assert.Equal("单价表已成功保存", Boxes.Last)
         Assert.Null(Application.OpenForms("pricesFrm_add"))
         Dim formNo = CStr(Scalar("select FormNo from PricesTB where dyeid=@p0 and createuser='admin'", id1))
         Assert.Matches("^GY\d{8}$", formNo)
         Assert.Equal(12.5D, CDec(Scalar("select prices from PricesTB where FormNo=@p0 and dyeid=@p1", formNo, id1)))
         Assert.Equal(3D, CDec(Scalar("select prices from PricesTB where FormNo=@p0 and dyeid=@p1", formNo, id2)))
+        ' The list, refilled after the save, shows the new list of today's dyes.
+        Assert.Equal(2, list.DyeDb.pricesTb_v.Select("FormNo='" & formNo & "'").Length)
+    End Sub
+
+    <Fact>
+    Public Sub PriceListShowsListsAndLatestPricesAndEditsAListUnderItsNumber()
+        Dim c1 = NewCode("DL"), c2 = c1 & "X"
+        Dim id1 = AddDye(c1), id2 = AddDye(c2)
+        Dim older = "A" & c1, newer = "B" & c1
+        Scalar("insert into PricesTB (dyeid,prices,pricesDate,FormNo,createuser) values (@p0,2,@p2,@p3,'admin'); insert into PricesTB (dyeid,prices,pricesDate,FormNo,createuser) values (@p1,3,@p2,@p3,'admin')", id1, id2, Today.AddDays(-30), older)
+        Scalar("insert into PricesTB (dyeid,prices,pricesDate,FormNo,createuser) values (@p0,5,@p1,@p2,'admin')", id1, Today.AddDays(-1), newer)
+        SignIn()
+        Dim list = DirectCast(Open("pricesFrm"), TieDye.pricesFrm)
+        Dim shown = Function() String.Join(",", list.DyeDb.pricesTb_v.Select("DyeCode in ('" & c1 & "','" & c2 & "')", "FormNo, DyeCode").Select(Function(r) r("FormNo") & ":" & r("DyeCode") & ":" & CDbl(r("prices"))))
+        list.DateTimePicker1.Value = Today.AddDays(-30)
+        list.btn_search.PerformClick()
+        Assert.Equal(older & ":" & c1 & ":2," & older & ":" & c2 & ":3," & newer & ":" & c1 & ":5", shown())
+        list.CheckBox1.Checked = True
+        list.btn_search.PerformClick()
+        Assert.Equal(older & ":" & c2 & ":3," & newer & ":" & c1 & ":5", shown())
+
+        ' A double-click on a line opens its list for editing; a changed price is saved under the same number.
+        list.CheckBox1.Checked = False
+        list.btn_search.PerformClick()
+        list.PricesTbvBindingSource.Position = list.PricesTbvBindingSource.Find("FormNo", older)
+        Dim opened As String = ""
+        OnForm(Of TieDye.pricesFrm_add)(
+            Sub(ed)
+                opened = ed.Text & ":" & ed.txt_FormNo.Text & ":" & ed.Grid2.RowCount
+                Dim row = ed.Grid2.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("col_dyeid").Value = id1)
+                ed.Grid2.CurrentCell = row.Cells("col_Prices")
+                ed.Grid2.BeginEdit(True)
+                ed.Grid2.EditingControl.Text = "2.5"
+                ed.Grid2.EndEdit()
+                ed.Button1.PerformClick()
+            End Sub)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(list.Grid1, {New DataGridViewCellEventArgs(0, list.PricesTbvBindingSource.Position)})
+        Pump()
+        Rethrow()
+        Assert.Equal("修改单价表:" & older & ":2", opened)
+        Assert.Equal(older & ":" & c1 & ":2.5," & older & ":" & c2 & ":3," & newer & ":" & c1 & ":5", shown())
     End Sub
 
     <Fact>
