@@ -141,6 +141,12 @@ Namespace TClass
             End Set
         End Property
 
+        ' Before a scroll bar of the grid moves, a wait window that is up stops taking events (waitfrm.Quiet).
+        Public Sub New()
+            AddHandler HorizontalScrollBar.ValueChanged, AddressOf waitfrm.Quiet
+            AddHandler VerticalScrollBar.ValueChanged, AddressOf waitfrm.Quiet
+        End Sub
+
         Protected Overrides Sub OnRowPostPaint(e As DataGridViewRowPostPaintEventArgs)
             MyBase.OnRowPostPaint(e)
             If p_displayrownum AndAlso RowHeadersVisible AndAlso e.RowIndex >= 0 Then

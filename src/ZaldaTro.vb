@@ -28,7 +28,7 @@ Module ZaldaTro
     ''' <remarks></remarks>
     Public public_jd = 0
     Public ThreadCancel = False
-    Public waitfrm_exit As Boolean
+    Public waitfrm_exit As Boolean = True
     Public Function encrypt(ByVal l_dm As String, ByVal l_jm As Boolean) As String
         Dim m_ac As Integer = 0
         Dim m_re As String = ""

@@ -356,4 +356,54 @@ Public Class RecipeTests
             user("b11") = old
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Issue 16: twenty refreshes with the lines scrolled right each end. A refresh stuck in Mono's
+    ''' ScrollWindow (its NoExpose event taken by the wait window's thread) is set free after 10 s
+    ''' (Unstick) and fails the test.
+    ''' </summary>
+    <Fact>
+    Public Sub TwentyRefreshesWithTheLinesScrolledRightEachEnd()
+        SignIn()
+        Dim u = Unique()
+        Dim ids = Basics(u)
+        NewRecipe("S" & u, ids, ids(3), ids(4), ids(5))
+        Dim frm = OpenRecipes()
+        frm.Text1.Text = "S" & u
+        frm.Grid2.Columns(2).Width = 1000
+        Dim bars = frm.Grid2.Controls.OfType(Of ScrollBar).Select(Function(b) b.Handle).ToArray
+        For i = 1 To 20
+            frm.Grid2.CurrentCell = frm.Grid2(4, 0) ' the quantity, on the right: the lines scroll right
+            Pump(50)
+            Dim stuck = False
+            Using New Threading.Timer(Sub() stuck = Unstick(bars), Nothing, 10000, 1000)
+                frm.btn_Refresh.PerformClick()
+            End Using
+            Assert.False(stuck, $"refresh {i} stuck")
+        Next
+    End Sub
+
+    ''' <summary>Closes the wait window and sends each scroll bar the NoExpose event it waits for.</summary>
+    Private Shared Function Unstick(bars() As IntPtr) As Boolean
+        TieDye.waitfrm_exit = True
+        Dim d = XOpenDisplay(IntPtr.Zero)
+        For Each b In bars
+            Dim ev(23) As IntPtr ' XNoExposeEvent: type 14, drawable fifth
+            ev(0) = New IntPtr(14)
+            ev(4) = b
+            XSendEvent(d, b, False, IntPtr.Zero, ev)
+        Next
+        XCloseDisplay(d)
+        Return True
+    End Function
+
+    <Runtime.InteropServices.DllImport("libX11")>
+    Private Shared Function XOpenDisplay(name As IntPtr) As IntPtr
+    End Function
+    <Runtime.InteropServices.DllImport("libX11")>
+    Private Shared Function XSendEvent(d As IntPtr, w As IntPtr, propagate As Boolean, mask As IntPtr, ev As IntPtr()) As Integer
+    End Function
+    <Runtime.InteropServices.DllImport("libX11")>
+    Private Shared Function XCloseDisplay(d As IntPtr) As Integer
+    End Function
 End Class
