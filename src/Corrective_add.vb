@@ -427,6 +427,7 @@ Public Class Corrective_add
         ' that CalculateQty sets (never validated by the user) is written here.
         txt_WaterQty.DataBindings("Text").WriteValue()
         ProcessBindingSource.EndEdit()
+        Grid1.AllowUserToAddRows = False
         ProcStep12BindingSource.EndEdit()
         With ProcessBindingSource
             If isnull(.Current("weight"), 0) = 0 Then

@@ -226,16 +226,25 @@ Namespace TClass
 
         Protected Overrides Sub OnAllowUserToAddRowsChanged(e As EventArgs)
             MyBase.OnAllowUserToAddRowsChanged(e)
-            If Not AllowUserToAddRows AndAlso added IsNot Nothing AndAlso MyBase.SetCurrentCellAddressCore(-1, -1, True, False, False) Then DropAdded()
+            If AllowUserToAddRows OrElse DataSource Is Nothing OrElse Not EndEdit() Then Return
+            If added IsNot Nothing AndAlso MyBase.SetCurrentCellAddressCore(-1, -1, True, False, False) AndAlso DropAdded() Then Return
+            ' A typed line still pending is put into the table, as .NET has done when the focus left the grid.
+            BindingContext(DataSource, DataMember).EndCurrentEdit()
+            DropExtraRows()
         End Sub
 
-        ' Deletes the added row if it still holds only defaults.
+        ' Deletes the added row if it is still untouched.
         Private Function DropAdded() As Boolean
             Dim r = added
             added = Nothing
-            If r Is Nothing OrElse r.Row.Table.Columns.Cast(Of DataColumn).Any(Function(c) Not c.AutoIncrement AndAlso Not Equals(r.Row(c), c.DefaultValue)) Then Return False
+            If r Is Nothing OrElse Not Untouched(r) Then Return False
             r.Delete()
             Return True
+        End Function
+
+        ' Only defaults, or "" where an edit was opened and closed without typing.
+        Private Shared Function Untouched(r As DataRowView) As Boolean
+            Return r.Row.Table.Columns.Cast(Of DataColumn).All(Function(c) c.AutoIncrement OrElse Equals(r.Row(c), c.DefaultValue) OrElse Equals(r.Row(c), ""))
         End Function
 
         ' Mono's DataView reports an added row again when the row is saved, and the grid then shows
@@ -282,7 +291,7 @@ Namespace TClass
 
         Protected Overrides Sub OnCellEndEdit(e As DataGridViewCellEventArgs)
             checkedCell = Nothing
-            If added IsNot Nothing AndAlso Rows(e.RowIndex).DataBoundItem Is added Then added = Nothing
+            If added IsNot Nothing AndAlso Rows(e.RowIndex).DataBoundItem Is added AndAlso Not Untouched(added) Then added = Nothing
             MyBase.OnCellEndEdit(e)
         End Sub
 

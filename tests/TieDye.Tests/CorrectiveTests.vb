@@ -96,6 +96,24 @@ Public Class CorrectiveTests
     End Sub
 
     <Fact>
+    Public Sub SavingWithTheCurrentCellOnTheNewRowSavesTheLinesWithoutAnEmptyOne()
+        Dim color = NewColor(), no = NewSheet(color)
+        SignIn()
+        Dim frm As TieDye.ProcessFrm = Open("ProcessFrm")
+        OnForm(Of TieDye.Corrective_add)(
+            Sub(c)
+                CopySheet(c, color)
+                c.Button2.PerformClick()
+                c.btn_Save.PerformClick()
+            End Sub)
+        frm.btn_add2.PerformClick()
+        Pump()
+        Rethrow()
+        Assert.Empty(Boxes)
+        Assert.Equal("1/1 1/2", String.Join(" ", Table("select d.Step, d.RowNo from ProcessDetail d join Process p on p.ProcID = d.ProcId where p.ProcFormNo = @p0 order by d.RowNo", no).Rows.Cast(Of DataRow).Select(Function(r) $"{r(0)}/{r(1)}")))
+    End Sub
+
+    <Fact>
     Public Sub CheckDataWantsColourAndWeightButNoProductName()
         Dim color = NewColor(), no = NewSheet(color)
         SignIn()

@@ -306,6 +306,43 @@ Public Class RecipeTests
         Assert.Equal($"1:{ids(5)}:3.5:1 2:{ids(4)}:2.5:1", Lines(rid))
     End Sub
 
+    ''' <summary>提交 with the current cell in the editor of the empty new row (as Mono opens it on Alt+T): the empty row is dropped and the recipe saved.</summary>
+    <Fact>
+    Public Sub SavingWithTheCurrentCellOnTheNewRowDropsTheEmptyRow()
+        SignIn()
+        Dim ids = Basics(Unique())
+        Dim rid = NewRecipe("W" & Unique(), ids, ids(3))
+        Dim ed As New TieDye.Recipe_Add(rid)
+        ed.Show()
+        Pump()
+        ed.Button6.PerformClick()
+        ed.Grid1.BeginEdit(True)
+        ed.btn_Cancel.PerformClick()
+        Pump()
+        Assert.Equal({"配方已成功保存"}, Boxes)
+        Assert.Equal($"1:{ids(3)}:1.5:1", Lines(rid))
+    End Sub
+
+    ''' <summary>提交 clicked while the quantity of a new last line is still in its editor: the line is saved as step 1.</summary>
+    <Fact>
+    Public Sub SavingWhileANewLineIsEditedSavesItAsStepOne()
+        SignIn()
+        Dim u = Unique()
+        Dim ids = Basics(u)
+        Dim rid = NewRecipe("V" & u, ids, ids(3))
+        Dim ed As New TieDye.Recipe_Add(rid)
+        ed.Show()
+        Pump()
+        ed.Button6.PerformClick()
+        TypeCell(ed.Grid1, "col_code1", 1, "DB" & u, "col_ActualQyt1", 1)
+        ed.Grid1.BeginEdit(True)
+        ed.Grid1.EditingControl.Text = "0.75"
+        ed.btn_Cancel.Focus()
+        ed.btn_Cancel.PerformClick()
+        Pump()
+        Assert.Equal($"1:{ids(3)}:1.5:1 2:{ids(4)}:0.75:1", Lines(rid))
+    End Sub
+
     ''' <summary>Recipe delete: refused while a sheet uses the recipe, else the recipe and its lines go.</summary>
     <Fact>
     Public Sub DeleteIsRefusedWhileASheetUsesTheRecipeAndOtherwiseRemovesItWithItsLines()
