@@ -253,11 +253,7 @@ Public Class Process_Add
         Else
             ' Pushes the bound text boxes into the rows so weight and product are read from the
             ' row.
-            ' Mono's EndEdit writes no box back, so each binding does it here (text that is not a
-            ' number is left out).
-            For Each b As Binding In BindingContext(ProcessBindingSource).Bindings
-                Try : b.WriteValue() : Catch : End Try
-            Next
+            WriteBoxes()
             ProcessBindingSource.EndEdit()
             ProcStep12BindingSource.EndEdit()
             With ProcessBindingSource
@@ -347,13 +343,18 @@ Public Class Process_Add
         txt_ProdName.Focus()
     End Sub
 
-    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
-        ' The preview uses the unsaved in-memory data: step 1 lines, then step 2 lines. Lines of
-        ' any other step are left out.
-        ' As on saving, each binding writes its box into the row (Mono's boxes do not).
+    ' Mono's EndEdit writes no box back, so each binding does it here (text that is not a number
+    ' is left out); the save and the preview both read the row.
+    Private Sub WriteBoxes()
         For Each b As Binding In BindingContext(ProcessBindingSource).Bindings
             Try : b.WriteValue() : Catch : End Try
         Next
+    End Sub
+
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
+        ' The preview uses the unsaved in-memory data: step 1 lines, then step 2 lines. Lines of
+        ' any other step are left out.
+        WriteBoxes()
         Dim mytb As DataTable = DyeDb.ProcStep12.Clone
         mytb.Clear()
         Dim selectedrows As DataRow() = DyeDb.ProcStep12.Select("step=1")
