@@ -123,6 +123,25 @@ Public Class RecipeTests
         Assert.Equal({"DA" & u}, frm.Grid2.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)))
     End Sub
 
+    ''' <summary>Issue 22: with the second row current, the quick filter filters the list, and the header and lines follow the row left.</summary>
+    <Fact>
+    Public Sub FilterWithTheSecondRowCurrentFiltersAndTheHeaderFollows()
+        SignIn()
+        Dim u = Unique()
+        Dim ids = Basics(u)
+        NewRecipe("Q" & u & "A", ids, ids(3))
+        NewRecipe("Q" & u & "B", ids, ids(4))
+        Dim frm = OpenRecipes()
+        frm.Text1.Text = "Q" & u
+        Pump()
+        frm.Grid1.CurrentCell = frm.Grid1(0, 1)
+        frm.Text1.Text = "Q" & u & "A"
+        Pump()
+        Assert.Equal(1, frm.Grid1.RowCount)
+        Assert.Equal("Q" & u & "A", frm.Text2.Text)
+        Assert.Equal({"DA" & u}, frm.Grid2.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)))
+    End Sub
+
     ''' <summary>Job 4: a new recipe through the editor (pickers, a typed and a picked dye line), then a change to it.</summary>
     <Fact>
     Public Sub EditorPicksTypesAndSavesANewRecipeThenAChange()
