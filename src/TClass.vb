@@ -217,6 +217,10 @@ Namespace TClass
             If cm Is Nothing OrElse rowIndex < 0 OrElse rowIndex <> NewRowIndex Then
                 Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
             End If
+            ' Mono's grid leaves a removed current row for the row below, here the new row, and keeps the
+            ' removed cell when that is refused; as in .NET, it goes to the list's current row instead,
+            ' which is selected once the row is gone (Mono selects the cell it asked for).
+            If rowIndex > cm.Count Then reselect = True : Return MyBase.SetCurrentCellAddressCore(If(cm.Position < 0, -1, columnIndex), cm.Position, setAnchorCellAddress, validateCurrentCell, False)
             ' A move that comes before the grid has caught up with a refilled list is left out.
             If rowIndex <> cm.Count OrElse Not MyBase.SetCurrentCellAddressCore(-1, -1, setAnchorCellAddress, validateCurrentCell, False) Then Return False
             adding = True
@@ -228,6 +232,13 @@ Namespace TClass
             added = TryCast(cm.Current, DataRowView)
             Return MyBase.SetCurrentCellAddressCore(columnIndex, cm.Position, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
         End Function
+
+        Private reselect As Boolean
+
+        Protected Overrides Sub OnRowsRemoved(e As DataGridViewRowsRemovedEventArgs)
+            MyBase.OnRowsRemoved(e)
+            If reselect Then reselect = False : CurrentCell = CurrentCell
+        End Sub
 
         Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
             If DataSource Is Nothing Then MyBase.OnUserAddedRow(e)

@@ -371,6 +371,31 @@ Public Class RecipeTests
         Assert.Equal($"1:{ids(3)}:1.5:1 2:{ids(4)}:0.75:1", Lines(rid))
     End Sub
 
+    ''' <summary>Issue 23: the typed last line deleted with the new row below: the line above becomes the current and selected cell, and 提交 saves the other two.</summary>
+    <Fact>
+    Public Sub DeletingTheLastLineAboveTheNewRowMovesUpAndSaves()
+        SignIn()
+        Dim u = Unique()
+        Dim ids = Basics(u)
+        Dim rid = NewRecipe("L" & u, ids, ids(3), ids(4))
+        Dim ed As New TieDye.Recipe_Add(rid)
+        ed.Show()
+        Pump()
+        ed.Button6.PerformClick()
+        TypeCell(ed.Grid1, "col_code1", 2, "DC" & u, "col_ActualQyt1", 2)
+        TypeCell(ed.Grid1, "col_ActualQyt1", 2, "0.5", "col_code1", 3)
+        Pump()
+        ed.Grid1.CurrentCell = ed.Grid1(0, 2)
+        ed.Button9.PerformClick()
+        Pump()
+        Assert.Equal(1, ed.Grid1.CurrentCellAddress.Y)
+        Assert.True(ed.Grid1.CurrentCell.Selected)
+        ed.btn_Cancel.PerformClick()
+        Pump()
+        Assert.Equal({"配方已成功保存"}, Boxes)
+        Assert.Equal($"1:{ids(3)}:1.5:1 2:{ids(4)}:2.5:1", Lines(rid))
+    End Sub
+
     ''' <summary>Recipe delete: refused while a sheet uses the recipe, else the recipe and its lines go.</summary>
     <Fact>
     Public Sub DeleteIsRefusedWhileASheetUsesTheRecipeAndOtherwiseRemovesItWithItsLines()
