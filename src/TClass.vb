@@ -269,22 +269,20 @@ Namespace TClass
 
         ' Mono's DataView reports an added row again when the row is saved, and the grid then shows
         ' it twice; once the current event is over, rows beyond the list are taken away.
+        ' Mono's CurrencyManager, when the list is reset (a new filter), fills the bound boxes from
+        ' its old position before it brings that position into the shorter list; this fails, the
+        ' DataView drops the failure, and the position and the grid keep the old list. As in .NET,
+        ' the position is brought into the list here first, then the manager hears of the reset.
         Protected Overrides Sub OnDataSourceChanged(e As EventArgs)
             MyBase.OnDataSourceChanged(e)
             Dim bs = TryCast(DataSource, BindingSource)
-            If bs IsNot Nothing Then AddHandler bs.ListChanged, Sub(s, a)
-                                                                    If a.ListChangedType = ComponentModel.ListChangedType.ItemAdded AndAlso IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf DropExtraRows))
-                                                                End Sub
-            ' Mono's CurrencyManager, when the list is reset (a new filter), fills the bound boxes from
-            ' its old position before it brings that position into the shorter list; this fails, the
-            ' DataView drops the failure, and the position and the grid keep the old list. As in .NET,
-            ' the position is brought into the list here first, then the manager hears of the reset.
             If bs Is Nothing Then Return
             Dim cm = bs.CurrencyManager, heard = CType([Delegate].CreateDelegate(GetType(ComponentModel.ListChangedEventHandler), cm, "ListChangedHandler"), ComponentModel.ListChangedEventHandler)
             RemoveHandler bs.ListChanged, heard
             AddHandler bs.ListChanged, Sub(s, a)
                                            If a.ListChangedType = ComponentModel.ListChangedType.Reset AndAlso cm.Position >= cm.Count Then GetType(CurrencyManager).GetField("listposition", Hidden).SetValue(cm, cm.Count - 1)
                                            heard(s, a)
+                                           If a.ListChangedType = ComponentModel.ListChangedType.ItemAdded AndAlso IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf DropExtraRows))
                                        End Sub
         End Sub
 
