@@ -209,6 +209,10 @@ Namespace TClass
 
         Protected Overrides Function SetCurrentCellAddressCore(columnIndex As Integer, rowIndex As Integer, setAnchorCellAddress As Boolean, validateCurrentCell As Boolean, throughMouseClick As Boolean) As Boolean
             If adding Then Return False
+            ' Mono's grid, as it takes away the current row of a deleted list row, moves to the row below
+            ' and sets the list's position there, one row past the row that took the deleted one's place.
+            ' As in .NET, the list's current row is kept; the grid goes there once the row is gone.
+            If removing AndAlso rowIndex >= 0 Then reselect = columnIndex : MyBase.SetCurrentCellAddressCore(-1, -1, setAnchorCellAddress, validateCurrentCell, False) : Return False
             Dim cm = If(DataSource Is Nothing OrElse BindingContext Is Nothing, Nothing, TryCast(BindingContext(DataSource, DataMember), CurrencyManager))
             If cm IsNot Nothing AndAlso added IsNot Nothing AndAlso rowIndex >= 0 AndAlso rowIndex <> cm.Position Then
                 If Not MyBase.SetCurrentCellAddressCore(-1, -1, setAnchorCellAddress, validateCurrentCell, False) Then Return False
@@ -220,7 +224,7 @@ Namespace TClass
             ' Mono's grid leaves a removed current row for the row below, here the new row, and keeps the
             ' removed cell when that is refused; as in .NET, it goes to the list's current row instead,
             ' which is selected once the row is gone (Mono selects the cell it asked for).
-            If rowIndex > cm.Count Then reselect = True : Return MyBase.SetCurrentCellAddressCore(If(cm.Position < 0, -1, columnIndex), cm.Position, setAnchorCellAddress, validateCurrentCell, False)
+            If rowIndex > cm.Count Then reselect = columnIndex : Return MyBase.SetCurrentCellAddressCore(If(cm.Position < 0, -1, columnIndex), cm.Position, setAnchorCellAddress, validateCurrentCell, False)
             ' A move that comes before the grid has caught up with a refilled list is left out.
             If rowIndex <> cm.Count OrElse Not MyBase.SetCurrentCellAddressCore(-1, -1, setAnchorCellAddress, validateCurrentCell, False) Then Return False
             adding = True
@@ -233,11 +237,14 @@ Namespace TClass
             Return MyBase.SetCurrentCellAddressCore(columnIndex, cm.Position, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
         End Function
 
-        Private reselect As Boolean
+        Private reselect As Integer = -1, removing As Boolean
 
         Protected Overrides Sub OnRowsRemoved(e As DataGridViewRowsRemovedEventArgs)
             MyBase.OnRowsRemoved(e)
-            If reselect Then reselect = False : CurrentCell = CurrentCell
+            If reselect < 0 Then Return
+            Dim c = reselect, p = BindingContext(DataSource, DataMember).Position
+            reselect = -1 : removing = False
+            If p >= 0 Then CurrentCell = Rows(p).Cells(c)
         End Sub
 
         Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
@@ -280,9 +287,13 @@ Namespace TClass
             Dim cm = bs.CurrencyManager, heard = CType([Delegate].CreateDelegate(GetType(ComponentModel.ListChangedEventHandler), cm, "ListChangedHandler"), ComponentModel.ListChangedEventHandler)
             RemoveHandler bs.ListChanged, heard
             AddHandler bs.ListChanged, Sub(s, a)
-                                           If a.ListChangedType = ComponentModel.ListChangedType.Reset AndAlso cm.Position >= cm.Count Then GetType(CurrencyManager).GetField("listposition", Hidden).SetValue(cm, cm.Count - 1)
+                                           Dim p = cm.Position, t = a.ListChangedType
+                                           If t = ComponentModel.ListChangedType.Reset AndAlso p >= cm.Count Then GetType(CurrencyManager).GetField("listposition", Hidden).SetValue(cm, cm.Count - 1)
+                                           If t = ComponentModel.ListChangedType.ItemDeleted Then removing = True
                                            heard(s, a)
-                                           If a.ListChangedType = ComponentModel.ListChangedType.ItemAdded AndAlso IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf DropExtraRows))
+                                           If t = ComponentModel.ListChangedType.ItemDeleted Then removing = False
+                                           If t = ComponentModel.ListChangedType.ItemMoved AndAlso (p = a.OldIndex OrElse p = a.NewIndex) Then cm.Position = a.OldIndex + a.NewIndex - p
+                                           If t = ComponentModel.ListChangedType.ItemAdded AndAlso IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf DropExtraRows))
                                        End Sub
         End Sub
 

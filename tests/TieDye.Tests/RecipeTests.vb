@@ -415,6 +415,42 @@ Public Class RecipeTests
         Assert.Equal($"1:{ids(3)}:1.5:1 2:{ids(4)}:2.5:1", Lines(rid))
     End Sub
 
+    ''' <summary>Deleting the first line leaves the line that took its place current: a second delete removes that line.</summary>
+    <Fact>
+    Public Sub TwoDeletesInARowRemoveTheTwoLinesShownCurrent()
+        SignIn()
+        Dim u = Unique()
+        Dim ids = Basics(u)
+        Dim ed As New TieDye.Recipe_Add(NewRecipe("R" & u, ids, ids(3), ids(4), ids(5)))
+        ed.Show()
+        Pump()
+        ed.Button6.PerformClick()
+        ed.Grid1.CurrentCell = ed.Grid1(0, 0)
+        ed.Button9.PerformClick()
+        Pump()
+        Assert.Equal($"DB{u}", ed.Grid1.CurrentRow.Cells("col_code1").Value)
+        ed.Button9.PerformClick()
+        Pump()
+        Assert.Equal($"DC{u}:1", Shown(ed))
+    End Sub
+
+    ''' <summary>The moved line stays current: ↑ twice takes the last line to the top.</summary>
+    <Fact>
+    Public Sub UpTwiceTakesTheLastLineToTheTop()
+        SignIn()
+        Dim u = Unique()
+        Dim ids = Basics(u)
+        Dim ed As New TieDye.Recipe_Add(NewRecipe("V" & u, ids, ids(3), ids(4), ids(5)))
+        ed.Show()
+        Pump()
+        ed.Grid1.CurrentCell = ed.Grid1(0, 2)
+        ed.Button1.PerformClick()
+        Pump()
+        ed.Button1.PerformClick()
+        Pump()
+        Assert.Equal($"DC{u}:1,DA{u}:2,DB{u}:3", Shown(ed))
+    End Sub
+
     ''' <summary>Recipe delete: refused while a sheet uses the recipe, else the recipe and its lines go.</summary>
     <Fact>
     Public Sub DeleteIsRefusedWhileASheetUsesTheRecipeAndOtherwiseRemovesItWithItsLines()
