@@ -247,7 +247,8 @@ Public Class Corrective_add
         End If
         ProcStep12BindingSource.RemoveCurrent()
         Dim i As Integer = 1
-        For Each dr As DataRow In DyeDb.ProcStep12.Rows
+        ' Renumbered in RowNo order, which the up and down buttons may have changed.
+        For Each dr As DataRow In DyeDb.ProcStep12.Select("", "RowNo")
             If dr.RowState <> DataRowState.Deleted Then
                 dr("RowNO") = i
                 i += 1

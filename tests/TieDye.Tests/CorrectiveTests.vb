@@ -113,6 +113,34 @@ Public Class CorrectiveTests
         Assert.Equal("1/1 1/2", String.Join(" ", Table("select d.Step, d.RowNo from ProcessDetail d join Process p on p.ProcID = d.ProcId where p.ProcFormNo = @p0 order by d.RowNo", no).Rows.Cast(Of DataRow).Select(Function(r) $"{r(0)}/{r(1)}")))
     End Sub
 
+    ''' <summary>删除行 renumbers the lines in the order shown, so a line moved with ↑ keeps its place.</summary>
+    <Fact>
+    Public Sub DeletingALineAfterAMoveKeepsTheOrderShown()
+        Dim color = NewColor(), no = NewSheet(color)
+        Scalar("insert into Dyestuff (DyeCode, DyeName, DyeUnits, DyeCategory) values (@p0, '助剂', 'kg', 1)", color & "P")
+        SignIn()
+        Dim frm As TieDye.ProcessFrm = Open("ProcessFrm")
+        OnForm(Of TieDye.Corrective_add)(
+            Sub(c)
+                CopySheet(c, color)
+                c.Button2.PerformClick()
+                OnForm(Of TieDye.DyeStuff2)(Sub(d)
+                                                        d.Text1.Text = color & "P"
+                                                        d.Btn_select.PerformClick()
+                                                    End Sub)
+                GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c.Grid1, {New DataGridViewCellEventArgs(0, c.Grid1.CurrentCell.RowIndex)})
+                c.ProcStep12BindingSource.Current("BasicQyt") = 2
+                c.Button3.PerformClick()
+                c.Grid1.CurrentCell = c.Grid1(1, 0)
+                c.Button4.PerformClick()
+                c.btn_Save.PerformClick()
+            End Sub)
+        frm.btn_add2.PerformClick()
+        Pump()
+        Rethrow()
+        Assert.Equal("P/1 D2/2", String.Join(" ", Table("select d.DyeCode, d.RowNo from ProcessDetail d join Process p on p.ProcID = d.ProcId where p.ProcFormNo = @p0 order by d.RowNo", no).Rows.Cast(Of DataRow).Select(Function(r) $"{r(0).ToString.Substring(8)}/{r(1)}")))
+    End Sub
+
     <Fact>
     Public Sub CheckDataWantsColourAndWeightButNoProductName()
         Dim color = NewColor(), no = NewSheet(color)
