@@ -189,13 +189,17 @@ Public Class DyeTests
                 ed.Grid2.BeginEdit(True)
                 ed.Grid2.EditingControl.Text = "2.5"
                 ed.Grid2.EndEdit()
+                ' 删行 on a saved line: the save deletes it.
+                ed.Grid2.CurrentCell = ed.Grid2.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("col_dyeid").Value = id2).Cells("col_Prices")
+                ed.Button2.PerformClick()
                 ed.Button1.PerformClick()
+                If ed.Visible Then ed.Close()
             End Sub)
         GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(list.Grid1, {New DataGridViewCellEventArgs(0, list.PricesTbvBindingSource.Position)})
         Pump()
         Rethrow()
         Assert.Equal("修改单价表:" & older & ":2", opened)
-        Assert.Equal(older & ":" & c1 & ":2.5," & older & ":" & c2 & ":3," & newer & ":" & c1 & ":5", shown())
+        Assert.Equal(older & ":" & c1 & ":2.5," & newer & ":" & c1 & ":5", shown())
     End Sub
 
     <Fact>
