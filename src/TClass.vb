@@ -147,8 +147,11 @@ Namespace TClass
             AddHandler VerticalScrollBar.ValueChanged, AddressOf waitfrm.Quiet
         End Sub
 
+        ' A row colour set by a RowPostPaint handler is drawn again, as .NET does on a style change.
         Protected Overrides Sub OnRowPostPaint(e As DataGridViewRowPostPaintEventArgs)
+            Dim fc = If(e.RowIndex >= 0, Rows(e.RowIndex).DefaultCellStyle.ForeColor, Nothing)
             MyBase.OnRowPostPaint(e)
+            If e.RowIndex >= 0 AndAlso e.RowIndex < MyBase.RowCount AndAlso Rows(e.RowIndex).DefaultCellStyle.ForeColor <> fc Then InvalidateRow(e.RowIndex)
             If p_displayrownum AndAlso RowHeadersVisible AndAlso e.RowIndex >= 0 Then
                 TextRenderer.DrawText(e.Graphics, (e.RowIndex + 1).ToString, RowHeadersDefaultCellStyle.Font,
                                       New Rectangle(e.RowBounds.Left, e.RowBounds.Top, RowHeadersWidth - 4, e.RowBounds.Height),
@@ -280,6 +283,8 @@ Namespace TClass
         ' its old position before it brings that position into the shorter list; this fails, the
         ' DataView drops the failure, and the position and the grid keep the old list. As in .NET,
         ' the position is brought into the list here first, then the manager hears of the reset.
+        ' When a sort key moves a row (the up and down buttons), Mono's manager keeps the position and
+        ' its grid refills in the first column; as in .NET, the current row follows, in its column.
         Protected Overrides Sub OnDataSourceChanged(e As EventArgs)
             MyBase.OnDataSourceChanged(e)
             Dim bs = TryCast(DataSource, BindingSource)
@@ -287,12 +292,13 @@ Namespace TClass
             Dim cm = bs.CurrencyManager, heard = CType([Delegate].CreateDelegate(GetType(ComponentModel.ListChangedEventHandler), cm, "ListChangedHandler"), ComponentModel.ListChangedEventHandler)
             RemoveHandler bs.ListChanged, heard
             AddHandler bs.ListChanged, Sub(s, a)
-                                           Dim p = cm.Position, t = a.ListChangedType
+                                           Dim p = cm.Position, t = a.ListChangedType, c = CurrentCellAddress.X
                                            If t = ComponentModel.ListChangedType.Reset AndAlso p >= cm.Count Then GetType(CurrencyManager).GetField("listposition", Hidden).SetValue(cm, cm.Count - 1)
                                            If t = ComponentModel.ListChangedType.ItemDeleted Then removing = True
                                            heard(s, a)
                                            If t = ComponentModel.ListChangedType.ItemDeleted Then removing = False
                                            If t = ComponentModel.ListChangedType.ItemMoved AndAlso (p = a.OldIndex OrElse p = a.NewIndex) Then cm.Position = a.OldIndex + a.NewIndex - p
+                                           If t = ComponentModel.ListChangedType.ItemMoved AndAlso c > 0 AndAlso CurrentCell IsNot Nothing Then CurrentCell = Rows(CurrentCell.RowIndex).Cells(c)
                                            If t = ComponentModel.ListChangedType.ItemAdded AndAlso IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf DropExtraRows))
                                        End Sub
         End Sub
