@@ -212,9 +212,10 @@ Namespace TClass
 
         Protected Overrides Function SetCurrentCellAddressCore(columnIndex As Integer, rowIndex As Integer, setAnchorCellAddress As Boolean, validateCurrentCell As Boolean, throughMouseClick As Boolean) As Boolean
             If adding Then Return False
-            ' Mono's grid, as it takes away the current row of a deleted list row, moves to the row below
-            ' and sets the list's position there, one row past the row that took the deleted one's place.
-            ' As in .NET, the list's current row is kept; the grid goes there once the row is gone.
+            ' Mono's grid, as it takes away its current row (a deleted list row or a doubled one), moves to
+            ' the row below, counted before the removal, and sets the list's position there: one row past
+            ' the row that took the deleted one's place, or the new row. As in .NET, the list's current
+            ' row is kept; the grid goes there once the row is gone.
             If removing AndAlso rowIndex >= 0 Then reselect = columnIndex : MyBase.SetCurrentCellAddressCore(-1, -1, setAnchorCellAddress, validateCurrentCell, False) : Return False
             Dim cm = If(DataSource Is Nothing OrElse BindingContext Is Nothing, Nothing, TryCast(BindingContext(DataSource, DataMember), CurrencyManager))
             If cm IsNot Nothing AndAlso added IsNot Nothing AndAlso rowIndex >= 0 AndAlso rowIndex <> cm.Position Then
@@ -224,10 +225,6 @@ Namespace TClass
             If cm Is Nothing OrElse rowIndex < 0 OrElse rowIndex <> NewRowIndex Then
                 Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
             End If
-            ' Mono's grid leaves a removed current row for the row below, here the new row, and keeps the
-            ' removed cell when that is refused; as in .NET, it goes to the list's current row instead,
-            ' which is selected once the row is gone (Mono selects the cell it asked for).
-            If rowIndex > cm.Count Then reselect = columnIndex : Return MyBase.SetCurrentCellAddressCore(If(cm.Position < 0, -1, columnIndex), cm.Position, setAnchorCellAddress, validateCurrentCell, False)
             ' A move that comes before the grid has caught up with a refilled list is left out.
             If rowIndex <> cm.Count OrElse Not MyBase.SetCurrentCellAddressCore(-1, -1, setAnchorCellAddress, validateCurrentCell, False) Then Return False
             adding = True
@@ -306,8 +303,10 @@ Namespace TClass
         Private Sub DropExtraRows()
             Dim cm = TryCast(BindingContext(DataSource, DataMember), CurrencyManager), shown = If(NewRowIndex >= 0, 1, 0)
             Do While cm IsNot Nothing AndAlso MyBase.RowCount - shown > cm.Count
+                removing = True
                 GetType(DataGridViewRowCollection).GetMethod("RemoveAtInternal", Hidden).Invoke(Rows, {MyBase.RowCount - shown - 1})
             Loop
+            removing = False
         End Sub
 
         ' Mono raises CellValidated before it stores the edited value, and stores it afterwards even

@@ -37,6 +37,16 @@ Public Class CorrectiveTests
         c.btn_SearchColorNo.PerformClick()
     End Sub
 
+    ' Adds a line (新增行) whose code is picked in DyeStuff2 (double-click on its code cell).
+    Private Sub PickLine(c As TieDye.Corrective_add, code As String)
+        c.Button2.PerformClick()
+        OnForm(Of TieDye.DyeStuff2)(Sub(d)
+                                                d.Text1.Text = code
+                                                d.Btn_select.PerformClick()
+                                            End Sub)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c.Grid1, {New DataGridViewCellEventArgs(0, c.Grid1.CurrentCell.RowIndex)})
+    End Sub
+
     ' Types text into a box and leaves it, as the user does.
     Private Sub Type(box As TextBox, text As String)
         box.Focus()
@@ -59,13 +69,7 @@ Public Class CorrectiveTests
             Sub(c)
                 CopySheet(c, color)
                 shown = c.txt_ColorNo.Text & " " & c.txt_cusname.Text & " " & c.txt_WaterQty.Text & " " & c.Text1.Text & " " & Lines(c)
-                ' A new line whose code is picked in DyeStuff2 (double-click on its code cell).
-                c.Button2.PerformClick()
-                OnForm(Of TieDye.DyeStuff2)(Sub(d)
-                                                        d.Text1.Text = color & "P"
-                                                        d.Btn_select.PerformClick()
-                                                    End Sub)
-                GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c.Grid1, {New DataGridViewCellEventArgs(0, c.Grid1.CurrentCell.RowIndex)})
+                PickLine(c, color & "P")
                 c.ProcStep12BindingSource.Current("BasicQyt") = 2
                 Type(c.txt_weight, "50")
                 OnForm(Of TieDye.Prt_Proc)(Sub(p)
@@ -123,12 +127,7 @@ Public Class CorrectiveTests
         OnForm(Of TieDye.Corrective_add)(
             Sub(c)
                 CopySheet(c, color)
-                c.Button2.PerformClick()
-                OnForm(Of TieDye.DyeStuff2)(Sub(d)
-                                                        d.Text1.Text = color & "P"
-                                                        d.Btn_select.PerformClick()
-                                                    End Sub)
-                GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c.Grid1, {New DataGridViewCellEventArgs(0, c.Grid1.CurrentCell.RowIndex)})
+                PickLine(c, color & "P")
                 c.ProcStep12BindingSource.Current("BasicQyt") = 2
                 c.Button3.PerformClick()
                 c.Grid1.CurrentCell = c.Grid1(1, 0)
