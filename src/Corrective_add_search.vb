@@ -2,9 +2,9 @@ Public Class Corrective_add_search
     '加修单查找窗口
     Private Sub Corrective_add_search_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ProcessTableAdapter.Connection.ConnectionString = getcnnstr()
-        ' The option is read only when the options table has columns; otherwise the checkbox stays
+        ' The option is read only when the options table has rows; otherwise the checkbox stays
         ' unchecked.
-        If SysOptionTB.Columns.Count > 0 Then CheckBox1.Checked = SysOptionTB.Rows(0).Item("CreateBlankCorrFrm")
+        If SysOptionTB.Rows.Count > 0 Then CheckBox1.Checked = SysOptionTB.Rows(0).Item("CreateBlankCorrFrm")
     End Sub
 
     Private Sub btn_search_Click(sender As Object, e As EventArgs) Handles btn_search.Click
