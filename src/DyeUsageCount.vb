@@ -16,10 +16,13 @@ Public Class DyeUsageCount
         t.Start()
         Threading.Thread.Sleep(0)
         ' cx runs on the UI thread. The flag is cleared before the progress thread starts and set
-        ' only after cx returns, then Join waits for that thread.
-        cx()
-        waitfrm_exit = True
-        t.Join()
+        ' once cx returns or throws, then Join waits for that thread.
+        Try
+            cx()
+        Finally
+            waitfrm_exit = True
+            t.Join()
+        End Try
     End Function
     Sub cx()
         If RadioButton3.Checked = True Then
@@ -77,7 +80,7 @@ Public Class DyeUsageCount
                 If Grid1(j, i).Value Is DBNull.Value Then
                     mxlApp.Cells(i + 2, j + 1) = ""
                 Else
-                    If Me.Grid1.Rows(i).Cells(j).Value = Nothing Then
+                    If Me.Grid1.Rows(i).Cells(j).Value Is Nothing Then
                         mxlApp.Cells(i + 2, j + 1) = ""
                     Else
                         mxlApp.Cells(i + 2, j + 1) = Me.Grid1.Rows(i).Cells(j).Value.ToString.Trim
