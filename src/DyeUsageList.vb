@@ -11,15 +11,18 @@ Public Class DyeUsageList
 
 
     Public Function startcx()
-        ' waitfrm_exit is cleared before the progress thread starts and set after cx returns, and
+        ' waitfrm_exit is cleared before the progress thread starts and set once cx ends, and
         ' Join then waits for that thread to end.
         Dim th As New System.Threading.Thread(Sub() showprogressbar("正在处理数据，请稍候", False))
         waitfrm_exit = False
         th.Start()
         System.Threading.Thread.Sleep(0)
-        cx()
-        waitfrm_exit = True
-        th.Join()
+        Try
+            cx()
+        Finally
+            waitfrm_exit = True
+            th.Join()
+        End Try
         Return Nothing
     End Function
 
@@ -87,7 +90,7 @@ Public Class DyeUsageList
                 If Me.Grid1(k, i).Value Is DBNull.Value Then
                     xlapp.Cells(i + 2, k + 1) = ""
                 Else
-                    If Me.Grid1.Rows(i).Cells(k).Value = Nothing Then
+                    If Me.Grid1.Rows(i).Cells(k).Value Is Nothing Then
                         xlapp.Cells(i + 2, k + 1) = ""
                     Else
                         xlapp.Cells(i + 2, k + 1) = Me.Grid1.Rows(i).Cells(k).Value.ToString.Trim
