@@ -49,11 +49,14 @@ Public Class ProcessFrm
             RadioButton1.Checked = False
         End If
         If DBset.Tables("users").Rows(0)("b2") = True And DBset.Tables("users").Rows(0)("b3") = True Then   '工艺单＋加修单
-            ' Turns on every control, including all add, modify and delete buttons, whatever b21
-            ' and b31 say. That is why modify and delete check the right for each row again.
+            ' Turns on every control, including all modify and delete buttons, whatever b21 and
+            ' b31 say; each add button then follows its own right. That is why modify and delete
+            ' check the right for each row again.
             For Each ctl As Control In Me.Controls
                 ctl.Enabled = True
             Next
+            btn_add1.Enabled = (DBset.Tables("users").Rows(0)("b21") = True)
+            btn_add2.Enabled = (DBset.Tables("users").Rows(0)("b31") = True)
             RadioButton3.Checked = True
         End If
         Timer1.Start()
@@ -75,9 +78,15 @@ Public Class ProcessFrm
         waitfrm_exit = False
         p.Start()
         Threading.Thread.Sleep(0)
-        cx()
+        Dim err As Exception = Nothing
+        Try
+            cx()
+        Catch ex As Exception
+            err = ex
+        End Try
         waitfrm_exit = True
         p.Join()
+        If err IsNot Nothing Then MsgBox("查询时出错：" & Chr(13) & err.Message, MsgBoxStyle.Exclamation, "提示")
     End Function
     Sub cx()
         If RadioButton1.Checked = False And RadioButton2.Checked = False And RadioButton3.Checked = False Then

@@ -298,7 +298,7 @@ Public Class ProcessTests
         Assert.Equal("0,1,0,1,0,1,1,1", enabled(frm))
         Assert.True(frm.RadioButton2.Checked)
         frm = user(1, 1, 0, 1)
-        Assert.Equal("1,1,1,1,1,1,1,1", enabled(frm))
+        Assert.Equal("1,1,1,1,0,1,1,1", enabled(frm))
         Assert.True(frm.RadioButton3.Checked)
         frm.txt_cus.Text = "客户" & color
         frm.btn_search.PerformClick()
