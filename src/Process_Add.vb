@@ -294,9 +294,9 @@ Public Class Process_Add
             Me.ProcessBindingSource.EndEdit()
             ProcessTableAdapter.Update(Me.DyeDb.Process)
             If Me.ProcID = 0 Then
-                ' The latest identity value of Process is taken as the new sheet's ID for its
-                ' detail lines.
-                mycmd.CommandText = "select IDENT_CURRENT('Process') "
+                ' The last identity value generated on this connection's session is taken as the
+                ' new sheet's ID for its detail lines.
+                mycmd.CommandText = "select @@IDENTITY "
                 myprocid = CInt(mycmd.ExecuteScalar)
             Else
                 myprocid = Me.ProcID
