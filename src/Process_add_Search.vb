@@ -56,11 +56,12 @@ Public Class Process_add_Search
         RecListTableAdapter.FillByColorNo(Me.DyeDb.RecList, "%" + Me.Text1.Text.Trim + "%")
         ProcessTableAdapter.FillByColorNoTop5(Me.DyeDb.Process, "%" + Me.Text1.Text.Trim + "%")
         If ProcessBindingSource.Count > 0 And isnull({SysOptionTB.Rows(0).Item("CreateFromProcFrm"), False}) Then
+            TabControl1.SelectedIndex = 1
             Grid2.Focus()
         Else
+            TabControl1.SelectedIndex = 0
             Grid1.Focus()
         End If
-        TabControl1.SelectedIndex = 0
     End Sub
 
     Private Sub Text1_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Text1.Enter
@@ -98,7 +99,10 @@ Public Class Process_add_Search
 
     Private Sub Grid2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Grid2.KeyDown
         If Grid2.RowCount = 0 Then Exit Sub
-        If Me.Modal And Not Grid2.CurrentRow.IsNewRow And e.KeyCode = Keys.Enter Then btn_select.PerformClick()
+        If Me.Modal And Not Grid2.CurrentRow.IsNewRow And e.KeyCode = Keys.Enter Then
+            btn_select.PerformClick()
+            e.Handled = True : Exit Sub
+        End If
     End Sub
 
     Private Sub Process_add_Search_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Closed

@@ -177,11 +177,13 @@ Public Class ProcessTests
         p.Show()
         Pump()
         p.txt_ColorNo.Text = color
+        ' With CreateFromProcFrm a search that finds sheets shows them.
         OnForm(Of TieDye.Process_add_Search)(Sub(f)
-                                                 f.TabControl1.SelectedIndex = 1
+                                                 f.btn_search.PerformClick()
+                                                 Assert.Equal(1, f.TabControl1.SelectedIndex)
                                                  f.btn_select.PerformClick()
                                              End Sub)
-        p.btn_SearchColorNo.PerformClick()
+        WithOption("CreateFromProcFrm", True, Sub() p.btn_SearchColorNo.PerformClick())
         Rethrow()
         Assert.Equal(0, p.ProcID)
         Assert.Equal("客户" & color, p.txt_cusname.Text)
