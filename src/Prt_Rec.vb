@@ -44,17 +44,17 @@ Public Class Prt_Rec
             ps.Landscape = land
             ' Only Custom, A4 and A5 set a paper size, and all three use the configured width and
             ' height. Any other name keeps the default paper.
-            If SysOptionTB.Rows(0)("PageName") = "Custom" Then
+            If SysOptionTB.Rows(0)("PageName").ToString = "Custom" Then
                 Dim paper As PaperSize
                 paper = New PaperSize("Custom", width, heght)
                 paper.RawKind = PaperKind.Custom
                 ps.PaperSize = paper
-            ElseIf SysOptionTB.Rows(0)("PageName") = "A4" Then
+            ElseIf SysOptionTB.Rows(0)("PageName").ToString = "A4" Then
                 Dim paper As PaperSize
                 paper = New PaperSize("A4", width, heght)
                 paper.RawKind = PaperKind.A4
                 ps.PaperSize = paper
-            ElseIf SysOptionTB.Rows(0)("PageName") = "A5" Then
+            ElseIf SysOptionTB.Rows(0)("PageName").ToString = "A5" Then
                 Dim paper As PaperSize
                 paper = New PaperSize("A5", width, heght)
                 paper.RawKind = PaperKind.A5
