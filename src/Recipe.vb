@@ -24,13 +24,26 @@ Public Class Recipe
     Private Sub Text1_TextChanged(sender As Object, e As EventArgs) Handles Text1.TextChanged
         ' Single quotes are doubled so a typed apostrophe cannot break the filter expression. The
         ' same text is matched against colour number, customer and material.
-        RecListBindingSource.Filter = String.Format(" ColorNo like '*{0}*' or cusName like '*{0}*' or Matname like '*{0}*'", Text1.Text.ToString().Trim().Replace("'", "''"))
+        RecListBindingSource.Filter = String.Format(" ColorNo like '*{0}*' or cusName like '*{0}*' or Matname like '*{0}*'", EscapeLikeValue(Text1.Text.ToString().Trim().Replace("'", "''")))
         ' When the filter hides every row, reload details for recid 0 rather than leave the
         ' previous recipe's dyes on screen.
         If Grid1.RowCount = 0 Then
             RecDetailTableAdapter.Fill(DyeDb.RecDetail, 0)
         End If
     End Sub
+
+    Private Function EscapeLikeValue(ByVal value As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In value
+            Select Case c
+                Case "*"c, "%"c, "["c, "]"c
+                    sb.Append("[").Append(c).Append("]")
+                Case Else
+                    sb.Append(c)
+            End Select
+        Next
+        Return sb.ToString()
+    End Function
 
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btn_Refresh.Click

@@ -121,6 +121,10 @@ Public Class RecipeTests
         frm.Text1.Text = "F" & u & "3"
         Pump()
         Assert.Equal({"DA" & u}, frm.Grid2.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)))
+        ' A typed % is matched as itself, as in a material named 100%棉.
+        frm.Text1.Text = "100%材料" & u
+        Pump()
+        Assert.Equal(0, frm.Grid1.RowCount)
     End Sub
 
     ''' <summary>Issue 22: with the second row current, the quick filter filters the list, and the header and lines follow the row left.</summary>
