@@ -63,7 +63,7 @@ Module SZGLModule
     End Sub
     Function checkVer()
         Dim oAssembly As Assembly = System.Reflection.Assembly.GetExecutingAssembly
-        Dim ver = oAssembly.GetName().Version.ToString.Replace(".", "")
+        Dim ver As Version = oAssembly.GetName().Version
 
         Dim newver As String = ""
         Using conn As New SqlConnection(getcnnstr)
@@ -73,13 +73,14 @@ Module SZGLModule
                 ' A failed read, including a null result from an empty s_upgrade, is swallowed and
                 ' leaves newver as last assigned.
                 newver = cmd.ExecuteScalar
-                newver = newver.Replace(".", "")
+                newver = newver.Trim
             Catch ex As Exception
 
             End Try
 
         End Using
-        If StrtoInt(ver) < StrtoInt(newver) Then
+        Dim storedVer As Version = Nothing
+        If Version.TryParse(newver, storedVer) AndAlso ver < storedVer Then
             Return True
         Else
             Return False
@@ -199,12 +200,12 @@ Public Module LocalReportExtensions
                 <MarginLeft>{3}in</MarginLeft>
                 <MarginRight>{4}in</MarginRight>
                 <MarginBottom>{5}in</MarginBottom>
-            </DeviceInfo>", {pageSettings.PaperSize.Width * 100,
-             pageSettings.PaperSize.Height * 100,
-             pageSettings.Margins.Top * 100,
-             pageSettings.Margins.Left * 100,
-             pageSettings.Margins.Right * 100,
-             pageSettings.Margins.Bottom * 100})
+            </DeviceInfo>", {pageSettings.PaperSize.Width / 100,
+             pageSettings.PaperSize.Height / 100,
+             pageSettings.Margins.Top / 100,
+             pageSettings.Margins.Left / 100,
+             pageSettings.Margins.Right / 100,
+             pageSettings.Margins.Bottom / 100})
         Dim warning As Microsoft.Reporting.WinForms.Warning() = Nothing
         Dim m_streams As List(Of System.IO.Stream)
         ' Captured by the PrintPage handler and advanced once per page, so it must start at 0 for
@@ -254,7 +255,7 @@ Public Module LocalReportExtensions
             Sub(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs)
                 ' Load a memory metafile, from the current PageStream indicated by
                 ' the value of m_currentPageIndex
-                Dim pageImage As New System.Drawing.Imaging.Metafile(m_streams(m_currentPageIndex))
+                Using pageImage As New System.Drawing.Imaging.Metafile(m_streams(m_currentPageIndex))
                 ' set a Rectangle for pageImage size
                 Dim adjustedRect As New Rectangle(e.PageBounds.Left - CInt(e.PageSettings.HardMarginX),
                                                 e.PageBounds.Top - CInt(e.PageSettings.HardMarginY),
@@ -266,6 +267,7 @@ Public Module LocalReportExtensions
 
                 ' DRAW the image on the page (scaling it to fit the adjustedRect)
                 e.Graphics.DrawImage(pageImage, adjustedRect)
+                End Using
 
                 ' move to the next page
                 m_currentPageIndex += 1
