@@ -109,7 +109,7 @@ Module ZaldaTro
             Gfile = Path.GetFileName(Gfile)
         ElseIf pathtype = 2 Then
             Gfile = Path.GetExtension(Gfile)
-        ElseIf pathtype = 3 Then
+        ElseIf pathtype = 3 AndAlso Gfile <> "" Then
             Gfile = Path.GetDirectoryName(Gfile)
         Else
         End If
@@ -351,6 +351,10 @@ Module ZaldaTro
         End If
         AddHandler printDoc.PrintPage, AddressOf PrintPage
         printDoc.Print()
+        printDoc.Dispose()
+        For Each pageStream As Stream In m_streams
+            pageStream.Close()
+        Next
     End Sub
     ' Routine, вызываемый локальной печати отчета .
     Private Function CreateStream(name As String, fileNameExtension As String, streamEncoding As Encoding, mimeType As String, willSeek As Boolean) As Stream
@@ -372,8 +376,9 @@ Module ZaldaTro
 
     ' Обработчик события печать , найденный в PrintDocument.PrintPage.
     Private Sub PrintPage(ByVal sender As Object, ByVal ev As PrintPageEventArgs)
-        Dim pageImage As New Metafile(m_streams(m_currentPageIndex))
-        ev.Graphics.DrawImage(pageImage, ev.PageBounds)
+        Using pageImage As New Metafile(m_streams(m_currentPageIndex))
+            ev.Graphics.DrawImage(pageImage, ev.PageBounds)
+        End Using
         m_currentPageIndex += 1
         ev.HasMorePages = (m_currentPageIndex < m_streams.Count)
     End Sub
@@ -473,7 +478,7 @@ Module ZaldaTro
         Dim strcnn As New SqlConnectionStringBuilder
         strcnn.ConnectionString = My.Settings.cnnstring()
         Dim ServerStr As String = strcnn.DataSource.ToUpper.Replace("\SQLEXPRESS", "")
-        Dim LocalHostIP() As String = {".", "(LOCAL)", "127.0.0.1", "*"}
+        Dim LocalHostIP() As String = {".", "(LOCAL)", "127.0.0.1", "*", "LOCALHOST", Dns.GetHostName().ToUpper}
         Dim objArray() As IPAddress = Dns.GetHostAddresses(Dns.GetHostName())
         Dim pinger As New Ping()
         For Each ipa As IPAddress In objArray
@@ -486,6 +491,7 @@ Module ZaldaTro
                 End If
             End If
         Next
+        pinger.Dispose()
         If LocalHostIP.Contains(ServerStr) Then
             Return True
         Else
