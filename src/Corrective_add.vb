@@ -68,7 +68,7 @@ Public Class Corrective_add
     
     Private Sub Corrective_add_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Label17 marks the same o1 option that rounds the water quantity in CalculateQty.
-        If SysOptionTB.Columns.Count > 0 AndAlso SysOptionTB.Rows(0).Item("o1") Then
+        If SysOptionTB.Rows.Count > 0 AndAlso SysOptionTB.Rows(0).Item("o1") Then
             Label17.Visible = True
         Else
             Label17.Visible = False
@@ -285,7 +285,7 @@ Public Class Corrective_add
         Else
             WaterRatio = isnull(txt_WaterRatio.Text, 0)
         End If
-        If SysOptionTB.Columns.Count > 0 AndAlso SysOptionTB.Rows(0).Item("o1") Then
+        If SysOptionTB.Rows.Count > 0 AndAlso SysOptionTB.Rows(0).Item("o1") Then
             ' With option o1 the water quantity is rounded to a multiple of 10. For example,
             ' weight 13 × ratio 7 = 91 gives 9.1, then 9, then 90. Without the option it stays at
             ' 91.
