@@ -361,7 +361,7 @@ Public Class Corrective_add
             ProcessBindingSource.EndEdit()
             ProcessTableAdapter.Update(DyeDb.Process)
             If Me.ProcID = 0 Then
-                cmd.CommandText = "select IDENT_CURRENT('Process') "
+                cmd.CommandText = "select @@IDENTITY "
                 Procid = cmd.ExecuteScalar
             Else
                 Procid = Me.ProcID

@@ -351,9 +351,9 @@ Public Class Recipe_Add
             Dim rid As Integer = 0
 
             If RecID = 0 Then
-                ' For a new recipe, the id is read as the current identity of table Recipe, inside
-                ' the same transaction.
-                Dim cmd As New SqlClient.SqlCommand("select IDENT_CURRENT('Recipe')", cn, tx)
+                ' For a new recipe, the id is the last identity made on this connection, inside the
+                ' same transaction.
+                Dim cmd As New SqlClient.SqlCommand("select @@IDENTITY", cn, tx)
                 rid = cmd.ExecuteScalar
             Else
                 rid = RecID
