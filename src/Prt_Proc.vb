@@ -71,8 +71,8 @@ Public Class Prt_Proc
         Dim pgs As System.Drawing.Printing.PageSettings = _
         New System.Drawing.Printing.PageSettings
         pgs.Landscape = CBool(Landscape)
-        If SysOptionTB.Rows(0).Item("PageName") = "Custom" Or
-            SysOptionTB.Rows(0).Item("PageName") = "A5" Then
+        If SysOptionTB.Rows(0).Item("PageName").ToString = "Custom" Or
+            SysOptionTB.Rows(0).Item("PageName").ToString = "A5" Then
             '此处设置省的打印机的纸张规格，如果大小不适合，省的打印机会自动纠正，最适合的是设置成A4纸张大小
             '实际打印的内容大小会按报表设置的大小打印。
             Dim pz As PaperSize = New PaperSize("Custom", PageWidth, PageHeight)
@@ -82,7 +82,7 @@ Public Class Prt_Proc
             pgs.PaperSize = pz
             pgs.Margins = New Margins(MgTop, MgLeft, MgRight, MgBottom)
             ReportViewer1.SetPageSettings(pgs)
-        ElseIf SysOptionTB.Rows(0).Item("PageName") = "A4" Then
+        ElseIf SysOptionTB.Rows(0).Item("PageName").ToString = "A4" Then
 
         End If
 
