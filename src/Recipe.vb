@@ -53,14 +53,17 @@ Public Class Recipe
 
     Public Function startcx()
         ' The progress window runs on its own thread while cx fills on this one; waitfrm_exit
-        ' tells it to close and Join waits until it has.
+        ' tells it to close once cx returns or throws, and Join waits until it has.
         Dim reader As New Threading.Thread(Sub() showprogressbar("正在处理数据，请稍候", False))
         waitfrm_exit = False
         reader.Start()
         Threading.Thread.Sleep(0)
-        cx()
-        waitfrm_exit = True
-        reader.Join()
+        Try
+            cx()
+        Finally
+            waitfrm_exit = True
+            reader.Join()
+        End Try
     End Function
 
 
