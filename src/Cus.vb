@@ -11,7 +11,7 @@ Public Class Cus
         If isnull(Text1.Text, "") = "" Then
             CustomerBindingSource.Filter = ""
         Else
-            CustomerBindingSource.Filter = String.Format("(CusCode LIKE '*{0}*') OR (CusName LIKE '*{0}*')", Text1.Text.Replace("'", "''").Replace("*", "[*]").Trim)
+            CustomerBindingSource.Filter = String.Format("(CusCode LIKE '*{0}*') OR (CusName LIKE '*{0}*')", EscapeLikeValue(Text1.Text.Replace("'", "''").Trim))
         End If
     End Sub
 

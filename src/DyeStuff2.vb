@@ -78,9 +78,9 @@ Public Class DyeStuff2
             DyestuffBindingSource.Filter = ""
         Else
             ' Single quotes are doubled so the text stays inside the filter's string literal, and
-            ' * is bracketed so it matches literally instead of acting as a wildcard. For example,
-            ' a'b becomes '*a''b*'. Trim runs after escaping.
-            DyestuffBindingSource.Filter = String.Format("(DyeCode LIKE '*{0}*') OR (DyeModel LIKE '*{0}*') OR (DyeRemarks LIKE '*{0}*') OR (DyeName LIKE '*{0}*')", Text1.Text.Replace("'", "''").Replace("*", "[*]").Trim)
+            ' * % [ ] are bracketed so they match literally instead of acting as patterns. For
+            ' example, a'b becomes '*a''b*'. Trim runs after escaping.
+            DyestuffBindingSource.Filter = String.Format("(DyeCode LIKE '*{0}*') OR (DyeModel LIKE '*{0}*') OR (DyeRemarks LIKE '*{0}*') OR (DyeName LIKE '*{0}*')", EscapeLikeValue(Text1.Text.Replace("'", "''").Trim))
         End If
     End Sub
 

@@ -11,7 +11,7 @@ Public Class Material
         If isnull(Text1.Text, "") = "" Then
             MaterialBindingSource.Filter = ""
         Else
-            MaterialBindingSource.Filter = String.Format("(MatCode LIKE '*{0}*') OR (MatName LIKE '*{0}*')", Text1.Text.Replace("'", "''").Replace("*", "[*]").Trim)
+            MaterialBindingSource.Filter = String.Format("(MatCode LIKE '*{0}*') OR (MatName LIKE '*{0}*')", EscapeLikeValue(Text1.Text.Replace("'", "''").Trim))
         End If
     End Sub
 

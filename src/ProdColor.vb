@@ -11,7 +11,7 @@ Public Class ProdColor
         If isnull(Text1.Text, "") = "" Then
             ProdColorBindingSource.Filter = ""
         Else
-            ProdColorBindingSource.Filter = String.Format("(ProdColor LIKE '*{0}*')", Text1.Text.Replace("'", "''").Replace("*", "[*]").Trim)
+            ProdColorBindingSource.Filter = String.Format("(ProdColor LIKE '*{0}*')", EscapeLikeValue(Text1.Text.Replace("'", "''").Trim))
         End If
     End Sub
 

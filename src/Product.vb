@@ -11,7 +11,7 @@ Public Class Product
         If isnull(Text1.Text, "") = "" Then
             ProductBindingSource.Filter = ""
         Else
-            ProductBindingSource.Filter = String.Format("(ProdCode LIKE '*{0}*') OR (ProdName LIKE '*{0}*')", Text1.Text.Replace("'", "''").Replace("*", "[*]").Trim)
+            ProductBindingSource.Filter = String.Format("(ProdCode LIKE '*{0}*') OR (ProdName LIKE '*{0}*')", EscapeLikeValue(Text1.Text.Replace("'", "''").Trim))
         End If
     End Sub
 

@@ -32,19 +32,6 @@ Public Class Recipe
         End If
     End Sub
 
-    Private Function EscapeLikeValue(ByVal value As String) As String
-        Dim sb As New System.Text.StringBuilder()
-        For Each c As Char In value
-            Select Case c
-                Case "*"c, "%"c, "["c, "]"c
-                    sb.Append("[").Append(c).Append("]")
-                Case Else
-                    sb.Append(c)
-            End Select
-        Next
-        Return sb.ToString()
-    End Function
-
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btn_Refresh.Click
         startcx()

@@ -167,6 +167,21 @@ Module ZaldaTro
         Return Convert.ToInt32(str)
     End Function
 
+    ' Puts each wildcard or bracket of a typed search text in brackets, so a LIKE filter matches it
+    ' as itself.
+    Public Function EscapeLikeValue(ByVal value As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In value
+            Select Case c
+                Case "*"c, "%"c, "["c, "]"c
+                    sb.Append("[").Append(c).Append("]")
+                Case Else
+                    sb.Append(c)
+            End Select
+        Next
+        Return sb.ToString()
+    End Function
+
 
     Public Sub DoForm(ByVal sFromName As String)
         If sFromName = "" Then Exit Sub

@@ -56,9 +56,9 @@ Public Class pricesFrm_add
         If isnull(TextBox1.Text, "") = "" Then
             DyestuffBindingSource.Filter = ""
         Else
-            ' A "*" is wrapped in brackets so it matches literally, and a quote is doubled so it
-            ' cannot end the filter string.
-            DyestuffBindingSource.Filter = String.Format("(DyeCode LIKE '*{0}*') OR (DyeModel LIKE '*{0}*') OR (DyeRemarks LIKE '*{0}*') OR (DyeName LIKE '*{0}*')", TextBox1.Text.Replace("*", "[*]").Replace("'", "''").Trim) '查找条件
+            ' A "*", "%", "[" or "]" is wrapped in brackets so it matches literally, and a quote is
+            ' doubled so it cannot end the filter string.
+            DyestuffBindingSource.Filter = String.Format("(DyeCode LIKE '*{0}*') OR (DyeModel LIKE '*{0}*') OR (DyeRemarks LIKE '*{0}*') OR (DyeName LIKE '*{0}*')", EscapeLikeValue(TextBox1.Text.Replace("'", "''").Trim)) '查找条件
         End If
     End Sub
 

@@ -44,6 +44,10 @@ Public Class DyeTests
         Assert.Equal(code, frm.Text1.Text)
         Assert.Equal(1, frm.DyestuffBindingSource.Count)
         Assert.Equal("助剂", frm.DyestuffBindingSource.Current("CategoryName"))
+        ' A typed % is matched as itself, as in a dye strength such as 150%.
+        frm.Text1.Text = "150%" & code
+        Assert.Equal(0, frm.DyestuffBindingSource.Count)
+        frm.Text1.Text = code
 
         Dim shown As String = ""
         OnAddForm(Sub(a)
