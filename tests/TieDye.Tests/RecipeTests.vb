@@ -127,7 +127,7 @@ Public Class RecipeTests
         Assert.Equal(0, frm.Grid1.RowCount)
     End Sub
 
-    ''' <summary>Issue 22: with the second row current, the quick filter filters the list, and the header and lines follow the row left.</summary>
+    ''' <summary>With the second row current, the quick filter filters the list, and the header and lines follow the row left.</summary>
     <Fact>
     Public Sub FilterWithTheSecondRowCurrentFiltersAndTheHeaderFollows()
         SignIn()
@@ -394,7 +394,7 @@ Public Class RecipeTests
         Assert.Equal($"1:{ids(3)}:1.5:1 2:{ids(4)}:0.75:1", Lines(rid))
     End Sub
 
-    ''' <summary>Issue 23: the typed last line deleted with the new row below: the line above becomes the current and selected cell, and 提交 saves the other two.</summary>
+    ''' <summary>The typed last line deleted with the new row below: the line above becomes the current and selected cell, and 提交 saves the other two.</summary>
     <Fact>
     Public Sub DeletingTheLastLineAboveTheNewRowMovesUpAndSaves()
         SignIn()
@@ -507,7 +507,7 @@ Public Class RecipeTests
     End Sub
 
     ''' <summary>
-    ''' Issue 16: twenty refreshes with the lines scrolled right each end. A refresh stuck in Mono's
+    ''' Twenty refreshes with the lines scrolled right each end. A refresh stuck in Mono's
     ''' ScrollWindow (its NoExpose event taken by the wait window's thread) is set free after 10 s
     ''' (Unstick) and fails the test.
     ''' </summary>
