@@ -79,7 +79,7 @@ Public Class DyeStuff2
         Else
             ' Single quotes are doubled so the text stays inside the filter's string literal, and
             ' * % [ ] are bracketed so they match literally instead of acting as patterns. For
-            ' example, a'b becomes '*a''b*'. Trim runs after escaping.
+            ' example, a'b becomes '*a''b*'. Trim runs after the quotes are doubled.
             DyestuffBindingSource.Filter = String.Format("(DyeCode LIKE '*{0}*') OR (DyeModel LIKE '*{0}*') OR (DyeRemarks LIKE '*{0}*') OR (DyeName LIKE '*{0}*')", EscapeLikeValue(Text1.Text.Replace("'", "''").Trim))
         End If
     End Sub

@@ -256,17 +256,17 @@ Public Module LocalReportExtensions
                 ' Load a memory metafile, from the current PageStream indicated by
                 ' the value of m_currentPageIndex
                 Using pageImage As New System.Drawing.Imaging.Metafile(m_streams(m_currentPageIndex))
-                ' set a Rectangle for pageImage size
-                Dim adjustedRect As New Rectangle(e.PageBounds.Left - CInt(e.PageSettings.HardMarginX),
-                                                e.PageBounds.Top - CInt(e.PageSettings.HardMarginY),
-                                                e.PageBounds.Width,
-                                                e.PageBounds.Height)
+                    ' set a Rectangle for pageImage size
+                    Dim adjustedRect As New Rectangle(e.PageBounds.Left - CInt(e.PageSettings.HardMarginX),
+                                                    e.PageBounds.Top - CInt(e.PageSettings.HardMarginY),
+                                                    e.PageBounds.Width,
+                                                    e.PageBounds.Height)
 
-                ' clean the background
-                e.Graphics.FillRectangle(Brushes.White, adjustedRect)
+                    ' clean the background
+                    e.Graphics.FillRectangle(Brushes.White, adjustedRect)
 
-                ' DRAW the image on the page (scaling it to fit the adjustedRect)
-                e.Graphics.DrawImage(pageImage, adjustedRect)
+                    ' DRAW the image on the page (scaling it to fit the adjustedRect)
+                    e.Graphics.DrawImage(pageImage, adjustedRect)
                 End Using
 
                 ' move to the next page
