@@ -359,7 +359,8 @@ Public Class Corrective_add
                 ProcessBindingSource.Current("FormNo") = cmd.ExecuteScalar
             End If
             ProcessBindingSource.EndEdit()
-            ProcessTableAdapter.Update(DyeDb.Process)
+            ' Copies are sent, so after a rollback the rows keep their changes for the next save.
+            ProcessTableAdapter.Update(DyeDb.Process.Copy)
             If Me.ProcID = 0 Then
                 cmd.CommandText = "select @@IDENTITY "
                 Procid = cmd.ExecuteScalar
@@ -375,7 +376,7 @@ Public Class Corrective_add
                 End If
             Next
             ProcStep12BindingSource.EndEdit()
-            ProcStep12TableAdapter.Update(DyeDb.ProcStep12)
+            ProcStep12TableAdapter.Update(DyeDb.ProcStep12.Copy)
 
             Tran.Commit()
         Catch ex As Exception

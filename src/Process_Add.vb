@@ -292,7 +292,8 @@ Public Class Process_Add
                 txt_FormNo.DataBindings(0).ReadValue() ' Mono does not show it and would write the box's old text back
             End If
             Me.ProcessBindingSource.EndEdit()
-            ProcessTableAdapter.Update(Me.DyeDb.Process)
+            ' Copies are sent, so after a rollback the rows keep their changes for the next save.
+            ProcessTableAdapter.Update(Me.DyeDb.Process.Copy)
             If Me.ProcID = 0 Then
                 ' The last identity value generated on this connection's session is taken as the
                 ' new sheet's ID for its detail lines.
@@ -308,7 +309,7 @@ Public Class Process_Add
                 ix("ProcID") = myprocid
             Next
             ProcStep12BindingSource.EndEdit()
-            ProcStep12TableAdapter.Update(DyeDb.ProcStep12)
+            ProcStep12TableAdapter.Update(DyeDb.ProcStep12.Copy)
             mytrans.Commit()
             addlog(Me.Text, "保存", "单号：" + ProcessBindingSource.Current("FormNo"))
         Catch ex As Exception

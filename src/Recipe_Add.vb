@@ -347,7 +347,8 @@ Public Class Recipe_Add
         Try
             Me.RecipeBindingSource.EndEdit()
             ' The recipe is saved before the lines because the lines need its id.
-            Me.RecipeTableAdapter.Update(Me.DyeDb.Recipe)
+            ' Copies are sent, so after a rollback the rows keep their changes for the next save.
+            Me.RecipeTableAdapter.Update(Me.DyeDb.Recipe.Copy)
             Dim rid As Integer = 0
 
             If RecID = 0 Then
@@ -366,7 +367,7 @@ Public Class Recipe_Add
                 End If
             Next
             Me.RecStep1BindingSource.EndEdit()
-            Me.RecStep1TableAdapter.Update(Me.DyeDb.RecStep1)
+            Me.RecStep1TableAdapter.Update(Me.DyeDb.RecStep1.Copy)
             tx.Commit()
             MsgBox("配方已成功保存", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "已保存")
             addlog(Me.Text, "保存", Me.RecipeBindingSource.Current("ColorNo"))

@@ -127,7 +127,8 @@ Public Class pricesFrm_add
             PricesTb_vTableAdapter.Connection = cnn
             PricesTb_vTableAdapter.Transaction = trn
             Try
-                PricesTb_vTableAdapter.Update(Me.DyeDb.pricesTb_v)
+                ' A copy is sent, so after a rollback the rows keep their changes for the next save.
+                PricesTb_vTableAdapter.Update(Me.DyeDb.pricesTb_v.Copy)
                 trn.Commit()
                 MsgBox("单价表已成功保存", vbInformation, "完成")
                 Me.DialogResult = DialogResult.OK

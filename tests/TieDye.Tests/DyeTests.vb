@@ -140,19 +140,24 @@ Public Class DyeTests
                 picked = frm.Grid2.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(1).Value)).ToArray
                 frm.Button1.PerformClick()
                 refused = Boxes.ToArray
-                For i = 0 To 1
+                ' A price too large for the column fails the save after the first line went out; the
+                ' corrected list then saves both lines.
+                For Each price In {"12.5", "1000000000000000", "3"}
+                    Dim i = If(price = "12.5", 0, 1)
                     frm.Grid2.CurrentCell = frm.Grid2.Rows(i).Cells("col_Prices")
                     frm.Grid2.BeginEdit(True)
-                    frm.Grid2.EditingControl.Text = {"12.5", "3"}(i)
+                    frm.Grid2.EditingControl.Text = price
                     frm.Grid2.EndEdit()
+                    If i = 1 Then frm.Button1.PerformClick()
                 Next
-                frm.Button1.PerformClick()
+                If frm.Visible Then frm.Close()
             End Sub)
         list.btn_add.PerformClick()
         Pump()
         Rethrow()
         Assert.Equal({c1, c2}, picked)
         Assert.Equal({"第 1 行没有输入单价，请检查"}, refused)
+        Assert.StartsWith("保存时发生了错误", Boxes(1))
         Assert.Equal("单价表已成功保存", Boxes.Last)
         Assert.Null(Application.OpenForms("pricesFrm_add"))
         Dim formNo = CStr(Scalar("select FormNo from PricesTB where dyeid=@p0 and createuser='admin'", id1))
