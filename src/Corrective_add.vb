@@ -459,7 +459,7 @@ Public Class Corrective_add
         Dim oldDyecode As String = ""
         Dim f As New DyeStuff2
         If Grid1.AllowUserToAddRows AndAlso Grid1.SelectedCells.Count > 0 AndAlso Grid1.RowCount - 1 = Grid1.SelectedCells.Item(0).RowIndex And Grid1.SelectedCells.Item(0).ColumnIndex = 0 Then
-        ElseIf Grid1.Columns(e.ColumnIndex).Name = "col_code1" Then
+        ElseIf e.ColumnIndex >= 0 AndAlso Grid1.Columns(e.ColumnIndex).Name = "col_code1" Then
             oldDyecode = isnull(Grid1.CurrentCell.Value, "")
         Else
             Exit Sub

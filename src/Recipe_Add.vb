@@ -455,7 +455,7 @@ Public Class Recipe_Add
         ' from the dye code column, prefilled with that cell's text.
         If Grid1.AllowUserToAddRows AndAlso Grid1.SelectedCells.Count > 0 AndAlso Grid1.RowCount - 1 = Grid1.SelectedCells(0).RowIndex And Grid1.SelectedCells(0).ColumnIndex = 0 Then
         Else
-            If Grid1.Columns(e.ColumnIndex).Name = "col_code1" Then
+            If e.ColumnIndex >= 0 AndAlso Grid1.Columns(e.ColumnIndex).Name = "col_code1" Then
                 DeyCodeText = Grid1.CurrentCell.Value
             Else
                 Exit Sub

@@ -69,6 +69,8 @@ Public Class CorrectiveTests
             Sub(c)
                 CopySheet(c, color)
                 shown = c.txt_ColorNo.Text & " " & c.txt_cusname.Text & " " & c.txt_WaterQty.Text & " " & c.Text1.Text & " " & Lines(c)
+                ' A double-click on a row header (column -1; Mono raises none) opens no picker.
+                c.GetType.GetMethod("Grid1_CellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {c.Grid1, New DataGridViewCellEventArgs(-1, 0)})
                 PickLine(c, color & "P")
                 c.ProcStep12BindingSource.Current("BasicQyt") = 2
                 Type(c.txt_weight, "50")

@@ -187,6 +187,8 @@ Public Class RecipeTests
         ' Changing the second line's quantity updates the same recipe.
         OnNext(Of TieDye.Recipe_Add)(
             Sub(ed)
+                ' A double-click on a row header (column -1; Mono raises none) opens no picker.
+                ed.GetType.GetMethod("Grid1_CellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ed, {ed.Grid1, New DataGridViewCellEventArgs(-1, 1)})
                 TypeCell(ed.Grid1, "col_ActualQyt1", 1, "1.25", "col_code1", 0)
                 ed.btn_Cancel.PerformClick()
             End Sub)
